@@ -1,0 +1,4 @@
+Partial Class GP
+    Inherits System.Windows.Forms.Form
+
+End Class

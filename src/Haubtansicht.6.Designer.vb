@@ -1,0 +1,52 @@
+Partial Class Haubtansicht
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Lab_Drohnentyp As Label
+    Friend WithEvents Lab_dischargeCount As Label
+    Friend WithEvents Lab_nonGPSCause As Label
+    Friend WithEvents Lab_lowVoltage As Label
+    Friend WithEvents Lab_batteryTemp As Label
+    Friend WithEvents Lab_totalVolt As Label
+    Friend WithEvents Lab_Volt5 As Label
+    Friend WithEvents Lab_Volt4 As Label
+    Friend WithEvents Lab_Volt6 As Label
+    Friend WithEvents Lab_currentMin As Label
+    Friend WithEvents Lab_Volt3 As Label
+    Friend WithEvents Lab_Volt2 As Label
+    Friend WithEvents Lab_Volt1 As Label
+    Friend WithEvents Lab_Current As Label
+    Friend WithEvents Lab_VoltMax As Label
+    Friend WithEvents Lab_CenterBattSNr As Label
+    Friend WithEvents Lab_isMotorsOn As Label
+    Friend WithEvents Lab_flightmode As Label
+    Friend WithEvents Lab_flyStateString As Label
+    Friend WithEvents Lab_flyState As Label
+    Friend WithEvents Lab_ControlModeSwitch As Label
+    Friend WithEvents Lab_ControlRudder As Label
+    Friend WithEvents Lab_ControlThrottle As Label
+    Friend WithEvents Lab_ControlElevator As Label
+    Friend WithEvents Lab_ControlAileron As Label
+    Friend WithEvents Lab_distanceTravelled As Label
+    Friend WithEvents Lab_directionOfTravelTrue As Label
+    Friend WithEvents Lab_relativeHeight As Label
+    Friend WithEvents Lab_distanceHP As Label
+    Friend WithEvents Lab_flightTime As Label
+    Friend WithEvents Lab_directionOfTravelMag As Label
+    Friend WithEvents Lab_homepointlatitude As Label
+    Friend WithEvents Lab_homepointlongitude As Label
+    Friend WithEvents Lab_velE As Label
+    Friend WithEvents Lab_velN As Label
+    Friend WithEvents Lab_vel As Label
+    Friend WithEvents Lab_FlugUhrzeit As Label
+    Friend WithEvents Lab_AccelX As Label
+    Friend WithEvents Lab_WattMax As Label
+    Friend WithEvents Lab_WattAvg As Label
+    Friend WithEvents Lab_WattMin As Label
+    Friend WithEvents Lab_Watts As Label
+    Friend WithEvents Lab_pressure As Label
+    Friend WithEvents Lab_Yaw As Label
+    Friend WithEvents Lab_Pitch As Label
+    Friend WithEvents Lab_Roll As Label
+    Friend WithEvents Lab_DatconVersion As Label
+    Friend WithEvents Lab_DateTimeLocal As Label
+End Class

@@ -1,0 +1,54 @@
+Partial Class Haubtansicht
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Lab_magmod As System.Windows.Forms.Label
+    Friend WithEvents Lab_magZ As System.Windows.Forms.Label
+    Friend WithEvents Lab_magY As System.Windows.Forms.Label
+    Friend WithEvents Lab_magX As System.Windows.Forms.Label
+    Friend WithEvents Lab_connectedToRC As System.Windows.Forms.Label
+    Friend WithEvents Lab_AccelZ As System.Windows.Forms.Label
+    Friend WithEvents Lab_AccelY As System.Windows.Forms.Label
+    Friend WithEvents Lab_flycCommand As System.Windows.Forms.Label
+    Friend WithEvents Lab_gyro As System.Windows.Forms.Label
+    Friend WithEvents Lab_GyroY As System.Windows.Forms.Label
+    Friend WithEvents Lab_gpsSats As System.Windows.Forms.Label
+    Friend WithEvents Lab_Latitude As System.Windows.Forms.Label
+    Friend WithEvents Lab_Longitude As System.Windows.Forms.Label
+    Friend WithEvents Lab_offSetTime As System.Windows.Forms.Label
+    Friend WithEvents Lab_timestamp As System.Windows.Forms.Label
+    Friend WithEvents WerkzeugToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FensterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents FlugdatenInKLMKonvertierenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FlugdatenInGPXKonvertierenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AnalysierenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SchnellanalyseToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Label225 As System.Windows.Forms.Label
+    Friend WithEvents ViewDS As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton3 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripDropDownButton1 As ToolStripDropDownButton
+    Friend WithEvents NormalToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents LangsamToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents TurboToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As ToolStripSeparator
+    Friend WithEvents ToolStripButton4 As ToolStripButton
+    Friend WithEvents ToolStripButton5 As ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator3 As ToolStripSeparator
+    Friend WithEvents ToolStripButton9 As ToolStripButton
+    Friend WithEvents ToolStripButton11 As ToolStripButton
+    Friend WithEvents ToolStripButton12 As ToolStripButton
+    Friend WithEvents ToolStripButton13 As ToolStripButton
+    Friend WithEvents ToolStripButton14 As ToolStripButton
+    Friend WithEvents ToolStripButton15 As ToolStripButton
+    Friend WithEvents ToolStripButton16 As ToolStripButton
+    Friend WithEvents ToolStripSeparator6 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator5 As ToolStripSeparator
+    Friend WithEvents ToolStripButton17 As ToolStripButton
+    Friend WithEvents ToolStripButton6 As ToolStripButton
+    Friend WithEvents ToolStripButton7 As ToolStripButton
+End Class

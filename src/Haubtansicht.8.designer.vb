@@ -1,0 +1,56 @@
+Public Partial Class Haubtansicht
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents NotifyIcon1 As System.Windows.Forms.NotifyIcon
+    Friend WithEvents HScrollBar1 As System.Windows.Forms.HScrollBar
+    Friend WithEvents ToolStripStatusLabel3 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel6 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents LogDateiBehälter As System.Windows.Forms.TextBox
+    Friend WithEvents Chk_vertraulich As CheckBox
+    Friend WithEvents Lab_flightAction As Label
+    Friend WithEvents Label10001 As Label
+    Friend WithEvents AnimationToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents StarteFluganimationToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents PauseFluganimationToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents BeendeFluiganimationToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem7 As ToolStripSeparator
+    Friend WithEvents StatistikEnergieToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents StatistikSpeedToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents StatistikSteuerungToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents StatistikStreckeToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem8 As ToolStripSeparator
+    Friend WithEvents HilfeToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents FeedbackSendenToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem9 As ToolStripSeparator
+    Friend WithEvents InfoÜberGPSLocAnalyzerMavicToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents KartenToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem10 As ToolStripSeparator
+    Friend WithEvents BingHybridMapToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents FensterToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents ControllerRCToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents AkkuToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents AntriebToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents HöheUndEntfernungToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem5 As ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem14 As ToolStripSeparator
+    Friend WithEvents EinstellungenToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents BerichtToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ArchivToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem13 As ToolStripSeparator
+    Friend WithEvents DatenbankInfoToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents DatenbankStatistikToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents LizenzvereinbarungToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem15 As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As ToolStripSeparator
+    Friend WithEvents ToolStripButton8 As ToolStripButton
+    Friend WithEvents ToolStripSeparator7 As ToolStripSeparator
+    Friend WithEvents DatenbankAnzeigenToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator8 As ToolStripSeparator
+    Friend WithEvents ToolStripButton18 As ToolStripButton
+    Friend WithEvents ToolStripMenuItem4 As ToolStripSeparator
+    Friend WithEvents ToolStripButton10 As ToolStripButton
+    Friend WithEvents ToolStripButton19 As ToolStripButton
+    Friend WithEvents ToolStripButton20 As ToolStripButton
+End Class

@@ -1,0 +1,65 @@
+Partial Class Haubtansicht
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStripButton21 As ToolStripButton
+    Friend WithEvents ToolStripSeparator9 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator11 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator12 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator13 As ToolStripSeparator
+    Friend WithEvents ToolStripLabel2 As ToolStripLabel
+    Friend WithEvents WarntonButton As ToolStripButton
+    Friend WithEvents ToolStripButton23 As ToolStripButton
+    Friend WithEvents ToolStripButton24 As ToolStripButton
+    Friend WithEvents ToolStripStatusLabel2 As ToolStripStatusLabel
+    Friend WithEvents AnalyseToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents Geschw As ToolStripLabel
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents ToolStripSeparator10 As ToolStripSeparator
+    Friend WithEvents ToolStripButton26 As ToolStripButton
+    Friend WithEvents ToolStripButton27 As ToolStripButton
+    Friend WithEvents ToolStripStatusLabel14 As ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel4 As ToolStripStatusLabel
+    Friend WithEvents FirmeWare As ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel7 As ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel8 As ToolStripStatusLabel
+    Friend WithEvents FirmwareDate As ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel10 As ToolStripStatusLabel
+    Friend WithEvents MCID As ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel12 As ToolStripStatusLabel
+    Friend WithEvents DateTime As ToolStripStatusLabel
+
+    Friend WithEvents FlugdatenAusDBLadenToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem6 As ToolStripSeparator
+    Friend WithEvents ManuelleDatenEinpflegenToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SetRange As ToolStripButton
+    Friend WithEvents DatenbankKomprimierenToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents DatenbankReparierenToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem11 As ToolStripSeparator
+    Friend WithEvents AnimationsgeschwindigkeitToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents Analyse1xToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents Schnell2xToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents Schneller5xToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents Turbo0xToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents FlugdatenAufnehmenToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem12 As ToolStripSeparator
+    Friend WithEvents Button1 As Button
+    Friend WithEvents Button2 As Button
+    Friend WithEvents Label111 As Label
+    Friend WithEvents Label113 As Label
+    Friend WithEvents Label114 As Label
+    Friend WithEvents Statistikabfragedialog As Panel
+    Friend WithEvents CheckBox1 As CheckBox
+    Friend WithEvents Button4 As Button
+    Friend WithEvents Button3 As Button
+    Friend WithEvents CheckBox2 As CheckBox
+    Friend WithEvents CheckBox3 As CheckBox
+    Friend WithEvents PictureBox1 As PictureBox
+    Friend WithEvents Label115 As Label
+    Friend WithEvents StatistikabfrageStreckenDialog As Panel
+    Friend WithEvents PictureBox2 As PictureBox
+    Friend WithEvents CheckBox7 As CheckBox
+    Friend WithEvents CheckBox8 As CheckBox
+    Friend WithEvents Button5 As Button
+    Friend WithEvents Button6 As Button
+    Friend WithEvents Label116 As Label
+End Class

@@ -1,0 +1,2 @@
+Partial Class LogAnalyzerMatrice100DataSet
+End Class

@@ -1,0 +1,53 @@
+Partial Class Viewer
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents KopterSNrToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PilotToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VornameToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NachnameToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WindstärkeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UmgebungstemperaturToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EingangEinsatzmeldungToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BesonderheitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ProblemToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BemerkungToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FlugdauerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FlugstreckeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MaxEntfernungToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MaxFlughöheToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MaxGeschwindigkeitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FlugmodusToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AkkuTemperaturProblemToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IMUTemperaturProblemToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RCSignalverlustToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LogdateiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripLabel8 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents FollowMeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HotpointToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WaypointToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GoHomeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripLabel7 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents FlugdatumToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents DataGridViewTextBoxColumn68 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn69 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn63 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn53 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn56 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn54 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn60 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn62 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn61 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn74 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn73 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn75 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn55 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn88 As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class
