@@ -1,5 +1,15 @@
 Module Analyse
 
+    'Berichtsteile und Zustand der Tiefenanalyse
+    Public KomplettFlugBericht As String = ""
+    Public KomplettFlugBerichtHeader As String = ""
+    Public KomplettFlugBerichtFuss As String = ""
+    Public KomplettSteuerung As String = ""
+    Public AnalyseMode As Integer = 0
+    Public T_Flag As Integer = 0
+    Public var_AnalyseArt As Integer = 0
+    Public FlugProtokoll As Boolean = False
+
     ''' <summary>
     ''' Builds the detailed flight report from the CSV rows in LogZeilen. Each non-empty row is
     ''' split on commas and must have at least 75 fields (indexes 0 to 74), or the field reads below

@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Class Haubtansicht
     Inherits System.Windows.Forms.Form
 

@@ -9,6 +9,9 @@ Imports System.Data.OleDb
 Partial Public Class Haubtansicht
     Inherits System.Windows.Forms.Form
 
+    'Gierwinkel der aktuellen Anzeige
+    Dim angle As Integer
+
     ''' <summary>
     ''' Loads one flight log, checks its header, and fills the main view, scroll range and menu
     ''' states. A file without the expected header disables the analysis controls instead.
@@ -653,6 +656,9 @@ Partial Public Class Haubtansicht
             End If
         End If
 
+    End Sub
+
+    Private Sub PlayFlugAnimation()
     End Sub
 
 End Class

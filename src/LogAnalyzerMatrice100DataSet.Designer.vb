@@ -2354,3 +2354,26 @@ Partial Public Class LogAnalyzerMatrice100DataSet
         End Property
     End Class
 End Class
+
+Namespace LogAnalyzerMatrice100DataSetTableAdapters
+    Partial Public Class tblManuellTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        Public Property ClearBeforeFill As Boolean
+        Public Function Fill(ByVal dataTable As LogAnalyzerMatrice100DataSet.tblManuellDataTable) As Integer
+            Return 0
+        End Function
+    End Class
+    Partial Public Class TableAdapterManager
+        Inherits Global.System.ComponentModel.Component
+        Public Property BackupDataSetBeforeUpdate As Boolean
+        Public Property tblManuellTableAdapter As tblManuellTableAdapter
+        Public Property UpdateOrder As UpdateOrderOption
+        Public Function UpdateAll(ByVal dataSet As LogAnalyzerMatrice100DataSet) As Integer
+            Return 0
+        End Function
+        Public Enum UpdateOrderOption
+            InsertUpdateDelete = 0
+            UpdateInsertDelete = 1
+        End Enum
+    End Class
+End Namespace

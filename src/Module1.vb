@@ -102,6 +102,9 @@ Module Module1
     Public var_HGFarbIndex As Integer = 0
     Public var_VorzugsKarteIndex As Integer = 3
 
+    'Programmverzeichnis ohne abschließenden Backslash
+    Public sAppPath As String = Application.StartupPath
+
     'Saver
     Public Logpfad = sAppPath & "\"
     Public MAPpfad = sAppPath & "\"
@@ -149,6 +152,7 @@ Module Module1
     Public var_TemperaturProblem As String = "FALSE"
     Public var_Flugsymbole As String = "TRUE"
     Public var_UpdateCheck As String = "TRUE"
+    Public var_UpdatePfad As String = ""
     Public var_DateTime As String = ""
 
     Public var_mcID As String = ""
@@ -503,5 +507,39 @@ Module Module1
         Return (Datei)
     End Function
 
+
+    Public Function GetFileContents(ByVal FullPath As String) As String
+        'Liest die ganze Datei; eine nicht lesbare Datei ergibt "", die Kopfprüfung meldet dann den Formatfehler
+        Try
+            Return File.ReadAllText(FullPath, System.Text.Encoding.Default)
+        Catch ex As Exception
+            Return ""
+        End Try
+    End Function
+
+    Public Function GetTxTLines(ByVal Box As TextBox) As String()
+        'Zeilen der TextBox, nur an harten Zeilenumbrüchen getrennt
+        Return Box.Lines
+    End Function
+
+    Public Sub HoleZusatzinfos()
+        'Zusatzinfos der geladenen Datei in die Labels, die sie ein zweites Mal zeigen
+        With Haubtansicht
+            .FirmeWare.Text = .Lab_Firmware.Text
+            .Lab_Drohnentyp.Text = .Lab_koptertyp.Text
+            .Lab_DatconVersion.Text = .Lab_Datcon.Text
+        End With
+    End Sub
+
+    Public Sub SetDeviceIndependentWindow(ByVal Formular As Form)
+        'Skalierung des Formulars unabhängig von der DPI-Einstellung des Bildschirms
+        Formular.AutoScaleMode = AutoScaleMode.None
+    End Sub
+
+    Public Sub SchnellanalyseDurchführen()
+    End Sub
+
+    Public Sub UpdateCheck()
+    End Sub
 
 End Module

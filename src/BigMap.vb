@@ -1,0 +1,3 @@
+Public Class BigMap
+
+End Class

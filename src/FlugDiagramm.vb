@@ -1,0 +1,3 @@
+Public Class FlugDiagramm
+
+End Class

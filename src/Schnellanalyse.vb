@@ -1,0 +1,3 @@
+Public Class Schnellanalyse
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Settings
+
+End Class

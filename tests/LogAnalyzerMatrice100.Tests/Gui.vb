@@ -1,0 +1,78 @@
+Imports System.Collections.Concurrent
+Imports System.Reflection
+Imports System.Threading
+
+''' <summary>
+''' Runs the tests' window work on one thread: the program's default form instances (My.Forms)
+''' belong to the thread that made them. Message boxes that the program opens are answered
+''' here and their texts kept in Meldungen.
+''' </summary>
+Friend Module Gui
+    Private ReadOnly Auftraege As New BlockingCollection(Of Action)
+    Private UiThread As Thread
+    Private WithEvents Waechter As System.Windows.Forms.Timer
+    Public ReadOnly Meldungen As New List(Of String)
+    ''' <summary>The button a message box is answered with (Yes where the box has it, else its first).</summary>
+    Public Antwort As DialogResult = DialogResult.Yes
+
+    ''' <summary>The program's default form instances (of this thread).</summary>
+    Friend ReadOnly Property Forms As Global.LogAnalyzerMatrice100.My.MyProject.MyForms
+        Get
+            Return Global.LogAnalyzerMatrice100.My.MyProject.Forms
+        End Get
+    End Property
+
+    Public Sub Run(ByVal Auftrag As Action)
+        If UiThread Is Nothing Then
+            UiThread = New Thread(Sub()
+                                      Waechter = New System.Windows.Forms.Timer With {.Interval = 50}
+                                      Waechter.Start()
+                                      For Each a In Auftraege.GetConsumingEnumerable()
+                                          a()
+                                      Next
+                                  End Sub)
+            UiThread.SetApartmentState(ApartmentState.STA)
+            UiThread.IsBackground = True
+            UiThread.Start()
+        End If
+        Dim Fertig As New ManualResetEventSlim(False)
+        Dim Fehler As Exception = Nothing
+        Auftraege.Add(Sub()
+                          Try
+                              Auftrag()
+                              Application.DoEvents()
+                          Catch ex As Exception
+                              Fehler = ex
+                          Finally
+                              Fertig.Set()
+                          End Try
+                      End Sub)
+        If Not Fertig.Wait(TimeSpan.FromMinutes(3)) Then Throw New TimeoutException("UI-Auftrag hängt")
+        If Fehler IsNot Nothing Then Throw New Exception(Fehler.ToString(), Fehler)
+    End Sub
+
+    ''' <summary>Loads a log of tests/Data through the program's own load path, as the database viewer drives it.</summary>
+    Public Sub LadeLog(ByVal Datei As String)
+        Dim Pfad As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", Datei)
+        Forms.Haubtansicht.Show()
+        Forms.Haubtansicht.ToolStripButton1.Tag = Pfad
+        db_LadenAusDB = True
+        Forms.Haubtansicht.ToolStripButton1.PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    Private Sub Waechter_Tick(sender As Object, e As EventArgs) Handles Waechter.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.GetType().Name <> "MessageBoxForm" Then Continue For
+            Dim Text As String = ""
+            For Each fi In f.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic)
+                If fi.FieldType Is GetType(String) AndAlso fi.Name.Contains("text") Then Text = CStr(fi.GetValue(f))
+            Next
+            Meldungen.Add(Text)
+            Dim Knoepfe = f.Controls.OfType(Of Button)().ToList()
+            Dim Knopf = Knoepfe.FirstOrDefault(Function(b) b.DialogResult = Antwort)
+            If Knopf Is Nothing Then Knopf = Knoepfe.FirstOrDefault()
+            If Knopf IsNot Nothing Then Knopf.PerformClick() Else f.Close()
+        Next
+    End Sub
+End Module
