@@ -236,9 +236,9 @@ Partial Public Class Haubtansicht
             ' appears once in the track.
             SatzArray = Split(LogZeilen(1), ",")
             Dim counter As Integer
-            Dim SatLatitude As String = SatzArray(0)
-            Dim SatLongnitude As String = SatzArray(1)
-            Dim SatAltitude As String = Format(Val(SatzArray(2)), "###0")
+            Dim SatLatitude As String = SatzArray(4)
+            Dim SatLongnitude As String = SatzArray(3)
+            Dim SatAltitude As String = Format(Val(SatzArray(10)), "###0")
 
             KLMtext = KLMtext & "<?xml version=" + Chr(34) + "1.0" + Chr(34) + " encoding=" + Chr(34) + "UTF-8" + Chr(34) & "?>" + vbCrLf
 
@@ -273,7 +273,7 @@ Partial Public Class Haubtansicht
             Dim Msg As MsgBoxResult
 
             ' Rows are read from LogZeilen(1) up to LogZeilen(AnzahlDatensaetze), so the array
-            ' must be filled from index 1. Each row needs at least three comma-separated fields.
+            ' must be filled from index 1. Each row needs at least eleven comma-separated fields.
             For counter = 1 To CInt(AnzahlDatensaetze)
 
                 ' The loop runs on the UI thread without processing messages. Update is what makes
@@ -282,16 +282,16 @@ Partial Public Class Haubtansicht
                 ProgressBar1.Update()
 
                 SatzArray = Split(LogZeilen(counter), ",")
-                SatLatitude = SatzArray(0)
-                SatLongnitude = SatzArray(1)
-                SatAltitude = Format(Val(SatzArray(2)), "###0")
+                SatLatitude = SatzArray(4)
+                SatLongnitude = SatzArray(3)
+                SatAltitude = Format(Val(SatzArray(10)), "###0")
 
                 ' Rows with an empty latitude or longitude are left out of the line rather than
                 ' written as points with empty coordinates.
                 If SatLatitude <> "" And SatLongnitude <> "" Then
-                    ' KML coordinates are longitude,latitude,altitude. That is the reverse of the
-                    ' log row, which has latitude in field 0 and longitude in field 1.
-                    KLMtext = KLMtext & SatLongnitude & "," & SatLatitude & "," & SatzArray(2) + vbCrLf
+                    ' KML coordinates are longitude,latitude,altitude: fields 3, 4 and 10
+                    ' (relativeHeight) of the log row.
+                    KLMtext = KLMtext & SatLongnitude & "," & SatLatitude & "," & SatzArray(10) + vbCrLf
                 End If
 
             Next
@@ -387,8 +387,8 @@ Partial Public Class Haubtansicht
                 ProgressBar1.Update()
 
                 SatzArray = Split(LogZeilen(counter), ",")
-                SatLatitude = SatzArray(0)
-                SatLongnitude = SatzArray(1)
+                SatLatitude = SatzArray(4)
+                SatLongnitude = SatzArray(3)
 
                 ' The track and segment are opened on the first pass. The record check at the top
                 ' makes the loop run at least once, so the closing tags after the loop always have
@@ -400,15 +400,15 @@ Partial Public Class Haubtansicht
                 End If
 
                 If SatLatitude <> "" And SatLongnitude <> "" Then
-                    ' GPX takes latitude and longitude as named attributes, so the order follows
-                    ' the log row here. Single-quoted attribute values are valid XML.
+                    ' GPX takes latitude and longitude as named attributes, so their order need
+                    ' not follow the log row. Single-quoted attribute values are valid XML.
                     xmltext = xmltext + "<trkpt lat='" + SatLatitude + "' lon='" + SatLongnitude + "'>" & vbCrLf
-                    xmltext = xmltext + "<ele>" + SatzArray(2) + "</ele>" & vbCrLf
-                    ' Fields 4 and 13 of the row become speed and satellite count. Every row with
-                    ' a position must therefore have at least 14 comma-separated fields, or the
-                    ' index is out of range.
-                    xmltext = xmltext + "<speed>" + SatzArray(4) + "</speed>" & vbCrLf
-                    xmltext = xmltext + "<sat>" + SatzArray(13) + "</sat>" & vbCrLf
+                    xmltext = xmltext + "<ele>" + SatzArray(10) + "</ele>" & vbCrLf
+                    ' Fields 27 (Vel:Composite) and 5 (numSats) of the row become speed and
+                    ' satellite count. Every row with a position must therefore have at least 28
+                    ' comma-separated fields, or the index is out of range.
+                    xmltext = xmltext + "<speed>" + SatzArray(27) + "</speed>" & vbCrLf
+                    xmltext = xmltext + "<sat>" + SatzArray(5) + "</sat>" & vbCrLf
                     xmltext = xmltext + "</trkpt>" & vbCrLf
 
                 End If

@@ -54,6 +54,7 @@ Partial Public Class Haubtansicht
             ' In database mode the path must already be in ToolStripButton1.Tag, and no dialog or
             ' extension check runs.
             Logfile = ToolStripButton1.Tag
+            db_LadenAusDB = False
         End If
 
 
@@ -177,6 +178,7 @@ Partial Public Class Haubtansicht
 
                     Log_DateTime = temp_DateTime
                     DateTime.Text = Log_DateTime
+                    var_DateTime = Log_DateTime
                     ' The time is the last 8 characters and the date the first 10, so the value
                     ' must start with the date and end with the time.
                     Lab_FlugUhrzeit.Text = Strings.Right(Log_DateTime, 8)
@@ -288,6 +290,7 @@ Partial Public Class Haubtansicht
             HoleZusatzinfos()
 
             KMLtext.Text = ""
+            GPXtext.Text = ""
 
             ' Concatenates three slices of Format(DateTime.Text, "short Date"): the last 4
             ' characters, then the first 2, then characters 4 and 5.
