@@ -546,7 +546,7 @@ Partial Public Class Haubtansicht
         End If
         ' This green marker needs more than 0.5, a stricter limit than the greater-than-zero test
         ' above.
-        If Lab_relativeHeight.Text > 0.5 Then
+        If Val(Lab_relativeHeight.Text) > 0.5 Then
             Controller.Label279.BackColor = Color.LimeGreen
         Else
             Controller.Label279.BackColor = Color.Transparent
@@ -658,7 +658,150 @@ Partial Public Class Haubtansicht
 
     End Sub
 
+    ''' <summary>
+    ''' Shows the record at the scroll bar position in the value labels (column numbers as in the
+    ''' header of LadeFlugdaten). Also fires when code sets Value.
+    ''' </summary>
+    Private Sub HScrollBar1_ValueChanged(sender As Object, e As EventArgs) Handles HScrollBar1.ValueChanged
+        ' Mono meldet schon das Setzen von Minimum im Designer; vor dem Laden gibt es keinen Datensatz
+        If AnzahlDatensaetze = 0 Then Exit Sub
+        akt_Satz = sLines(HScrollBar1.Value)
+        SatzArray = Split(akt_Satz, ",")
+
+        Lab_Ticks.Text = SatzArray(0)
+        Lab_offSetTime.Text = SatzArray(1)
+        Lab_flightTime.Text = SatzArray(2)
+        ' Bei "vertraulich" bleiben die Koordinaten maskiert
+        If Chk_vertraulich.Checked = False Then
+            Lab_Longitude.Text = SatzArray(3)
+            Lab_Latitude.Text = SatzArray(4)
+            Lab_homepointlongitude.Text = SatzArray(37)
+            Lab_homepointlatitude.Text = SatzArray(38)
+        End If
+        Lab_gpsSats.Text = SatzArray(5)
+        Lab_pressure.Text = SatzArray(8)
+        Lab_vpsHeight.Text = SatzArray(9)
+        Lab_relativeHeight.Text = SatzArray(10)
+        Lab_AccelX.Text = SatzArray(12)
+        Lab_AccelY.Text = SatzArray(13)
+        Lab_AccelZ.Text = SatzArray(14)
+        Lab_Accel.Text = SatzArray(15)
+        Lab_GyroX.Text = SatzArray(16)
+        Lab_GyroY.Text = SatzArray(17)
+        Lab_GyroZ.Text = SatzArray(18)
+        Lab_gyro.Text = SatzArray(19)
+        Lab_magX.Text = SatzArray(20)
+        Lab_magY.Text = SatzArray(21)
+        Lab_magZ.Text = SatzArray(22)
+        Lab_magmod.Text = SatzArray(23)
+        Lab_velN.Text = SatzArray(24)
+        Lab_velE.Text = SatzArray(25)
+        Lab_velD.Text = SatzArray(26)
+        Lab_vel.Text = SatzArray(27)
+        Lab_velH.Text = SatzArray(28)
+        Lab_velGPSH.Text = SatzArray(29)
+        Lab_Roll.Text = SatzArray(30)
+        Lab_Pitch.Text = SatzArray(31)
+        Lab_Yaw.Text = SatzArray(32)
+        Lab_Yaw360.Text = SatzArray(33)
+        Lab_totalGyroZ.Text = SatzArray(34)
+        Lab_magYaw.Text = SatzArray(35)
+        Lab_distanceHP.Text = SatzArray(36)
+        Lab_distanceTravelled.Text = SatzArray(39)
+        Lab_directionOfTravelMag.Text = SatzArray(40)
+        Lab_directionOfTravelTrue.Text = SatzArray(41)
+        Lab_IMUtemp.Text = SatzArray(42)
+        Lab_flyState.Text = SatzArray(43)
+        Lab_flyStateString.Text = SatzArray(44)
+        Lab_flycCommand.Text = SatzArray(45)
+        Lab_flightAction.Text = SatzArray(46)
+        Lab_nonGPSCause.Text = SatzArray(47)
+        Lab_connectedToRC.Text = SatzArray(48)
+        Lab_lowVoltage.Text = SatzArray(49)
+        Lab_ControlModeSwitch.Text = SatzArray(50)
+        Lab_ControlAileron.Text = SatzArray(51)
+        Lab_ControlElevator.Text = SatzArray(52)
+        Lab_ControlRudder.Text = SatzArray(53)
+        Lab_ControlThrottle.Text = SatzArray(54)
+        Lab_Volt1.Text = SatzArray(55)
+        Lab_Volt2.Text = SatzArray(56)
+        Lab_Volt3.Text = SatzArray(57)
+        Lab_Volt4.Text = SatzArray(58)
+        Lab_Volt5.Text = SatzArray(59)
+        Lab_Volt6.Text = SatzArray(60)
+        Lab_Current.Text = SatzArray(61)
+        Lab_totalVolt.Text = SatzArray(62)
+        Lab_batteryTemp.Text = SatzArray(63)
+        Lab_VoltSpread.Text = SatzArray(64)
+        Lab_Watts.Text = SatzArray(65)
+        Lab_currentMin.Text = SatzArray(66)
+        Lab_CurrentMax.Text = SatzArray(67)
+        Lab_CurrentAvg.Text = SatzArray(68)
+        Lab_VoltMin.Text = SatzArray(69)
+        Lab_VoltMax.Text = SatzArray(70)
+        Lab_VoltAvg.Text = SatzArray(71)
+        Lab_WattMin.Text = SatzArray(72)
+        Lab_WattMax.Text = SatzArray(73)
+        Lab_WattAvg.Text = SatzArray(74)
+
+        ' Label114 zuerst, denn Label111_TextChanged gibt im Range-Modus Label114 an BigMap weiter
+        If SetRange.Checked Then Label114.Text = Format(HScrollBar1.Value, "#######0")
+        Label111.Text = Format(HScrollBar1.Value, "#######0")
+    End Sub
+
+    ''' <summary>
+    ''' Steps the scroll bar through the range (Button1..Button2 with SetRange, else the whole
+    ''' log). After Pause it goes on at the current position, otherwise at the range start.
+    ''' var_Step 1/2/5/30 is the stride; 300 and 1000 (Zeitlupe) step one record and wait that many
+    ''' milliseconds. DoEvents lets Pause, Stop and speed changes act during the run.
+    ''' </summary>
     Private Sub PlayFlugAnimation()
+        If Animation Then Exit Sub
+
+        Dim Start As Long = 1
+        Dim Ende As Long = AnzahlDatensaetze
+        If SetRange.Checked Then
+            Start = Val(Button1.Text)
+            Ende = Val(Button2.Text)
+        End If
+        If AniPause = False Then HScrollBar1.Value = Start
+
+        AniStop = False
+        AniPause = False
+        Animation = True
+
+        Do While Animation And HScrollBar1.Value < Ende
+            If var_Step >= 300 Then
+                HScrollBar1.Value = HScrollBar1.Value + 1
+                Dim Warten As Date = Now.AddMilliseconds(var_Step)
+                Do While Animation And Now < Warten
+                    Application.DoEvents()
+                    Threading.Thread.Sleep(5)
+                Loop
+            Else
+                HScrollBar1.Value = Min(HScrollBar1.Value + var_Step, Ende)
+            End If
+            Application.DoEvents()
+        Loop
+
+        ' Am Ende und nach Stop ist die Animation beendet; nach Pause bleiben die Flags der Pause
+        SetRange.Enabled = True
+        Button1.Enabled = True
+        Button2.Enabled = True
+        If AniPause = False Then AniStop = True
+        Animation = False
+    End Sub
+
+    Private Sub StarteFluganimationToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles StarteFluganimationToolStripMenuItem.Click
+        ToolStripButton3_Click(sender, e)
+    End Sub
+
+    Private Sub PauseFluganimationToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PauseFluganimationToolStripMenuItem.Click
+        ToolStripButton5_Click(sender, e)
+    End Sub
+
+    Private Sub BeendeFluiganimationToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BeendeFluiganimationToolStripMenuItem.Click
+        ToolStripButton4_Click(sender, e)
     End Sub
 
 End Class
