@@ -707,7 +707,19 @@ Partial Public Class Haubtansicht
 
     End Sub
 
-    Private Sub Haubtansicht_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs)
+    Private Sub Haubtansicht_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        'Gespeicherte Einstellungen einmal lesen; ohne Datei bleiben die Vorgaben aus Module1
+        If IO.File.Exists(Settings.EinstellungsDatei) Then
+            For Each Zeile As String In IO.File.ReadAllLines(Settings.EinstellungsDatei)
+                Dim Teil() As String = Split(Zeile, "=", 2)
+                GetType(Module1).GetField(Teil(0)).SetValue(Nothing, Teil(1))
+            Next
+        End If
+        WarntonButton.Enabled = True
+        WarntonButton.Checked = UCase(var_WarntonEin) = "TRUE"
+    End Sub
+
+    Private Sub Haubtansicht_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         Settings.Show()
         Settings.Close()
     End Sub

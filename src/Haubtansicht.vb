@@ -411,7 +411,7 @@ Partial Public Class Haubtansicht
     End Sub
 
 
-    Private Sub BeendenToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BeendenToolStripMenuItem.Click
+    Private Sub BeendenToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BeendenToolStripMenuItem.Click, ToolStripButton9.Click
         Dim Beenden As String
 
         Beenden = MsgBox("Soll die Anwendung wirklich geschlossen werden?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Anwendung beenden")

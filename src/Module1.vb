@@ -540,6 +540,20 @@ Module Module1
     End Sub
 
     Public Sub UpdateCheck()
+        'Neueste Versionsnummer als Text von var_UpdatePfad (Internet-Adresse, file:// oder Dateipfad) mit PRG_Version vergleichen
+        Dim Neueste As String
+        Try
+            Using Client As New Net.WebClient()
+                Neueste = Trim(Client.DownloadString(var_UpdatePfad))
+            End Using
+            If New Version(Neueste.TrimStart("V"c, "v"c)) > New Version(PRG_Version.TrimStart("V"c)) Then
+                MsgBox("Es gibt eine neuere Version: " & Neueste & vbCrLf & "Installierte Version: " & PRG_Version, MsgBoxStyle.Information, "Auf Update prüfen")
+            Else
+                MsgBox("Sie verwenden die aktuelle Version " & PRG_Version & ".", MsgBoxStyle.Information, "Auf Update prüfen")
+            End If
+        Catch ex As Exception
+            MsgBox("Die Prüfung auf eine neuere Version war nicht möglich.", MsgBoxStyle.Exclamation, "Auf Update prüfen")
+        End Try
     End Sub
 
 End Module
