@@ -68,11 +68,16 @@ Public Class EinstellungenTests
                     Try
                         Dim h = Forms.Haubtansicht
                         h.Show()
+                        Gui.Antwort = DialogResult.No
+                        h.ToolStripButton9.PerformClick()
+                        Assert.False(h.IsDisposed)
+                        Gui.Antwort = DialogResult.Yes
                         h.ToolStripButton9.PerformClick()
                         Assert.Equal("Soll die Anwendung wirklich geschlossen werden?", Gui.Meldungen.Last())
                         Assert.True(h.IsDisposed)
                         Assert.NotSame(h, Forms.Haubtansicht)
                     Finally
+                        Gui.Antwort = DialogResult.Yes
                         File.Delete(Global.LogAnalyzerMatrice100.Settings.EinstellungsDatei)
                     End Try
                 End Sub)

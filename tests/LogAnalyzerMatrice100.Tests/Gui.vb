@@ -70,7 +70,9 @@ Friend Module Gui
             Next
             Meldungen.Add(Text)
             Dim Knoepfe = f.Controls.OfType(Of Button)().ToList()
-            Dim Knopf = Knoepfe.FirstOrDefault(Function(b) b.DialogResult = Antwort)
+            'Monos Knöpfe tragen kein DialogResult: dann nach ihrer Aufschrift
+            Dim Aufschrift = Antwort.ToString()
+            Dim Knopf = Knoepfe.FirstOrDefault(Function(b) b.DialogResult = Antwort OrElse b.Text.Replace("&", "") = Aufschrift)
             If Knopf Is Nothing Then Knopf = Knoepfe.FirstOrDefault()
             If Knopf IsNot Nothing Then Knopf.PerformClick() Else f.Close()
         Next
