@@ -428,7 +428,7 @@ Partial Public Class Haubtansicht
     ''' <summary>
     ''' Range selection and both end buttons stay disabled until stop or pause enables them again.
     ''' </summary>
-    Private Sub ToolStripButton3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton3.Click
+    Private Sub ToolStripButton3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton3.Click, StarteFluganimationToolStripMenuItem.Click
         SetRange.Enabled = False
         Button1.Enabled = False
         Button2.Enabled = False
@@ -440,7 +440,7 @@ Partial Public Class Haubtansicht
     ''' <summary>
     ''' Stop and pause differ only in AniStop and AniPause; both clear Animation.
     ''' </summary>
-    Private Sub ToolStripButton4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton4.Click
+    Private Sub ToolStripButton4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton4.Click, BeendeFluiganimationToolStripMenuItem.Click
         SetRange.Enabled = True
         Button1.Enabled = True
         Button2.Enabled = True
@@ -450,7 +450,7 @@ Partial Public Class Haubtansicht
     End Sub
 
 
-    Private Sub ToolStripButton5_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton5.Click
+    Private Sub ToolStripButton5_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton5.Click, PauseFluganimationToolStripMenuItem.Click
         SetRange.Enabled = True
         Button1.Enabled = True
         Button2.Enabled = True
@@ -793,18 +793,6 @@ Partial Public Class Haubtansicht
         Button2.Enabled = True
         If AniPause = False Then AniStop = True
         Animation = False
-    End Sub
-
-    Private Sub StarteFluganimationToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles StarteFluganimationToolStripMenuItem.Click
-        ToolStripButton3_Click(sender, e)
-    End Sub
-
-    Private Sub PauseFluganimationToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PauseFluganimationToolStripMenuItem.Click
-        ToolStripButton5_Click(sender, e)
-    End Sub
-
-    Private Sub BeendeFluiganimationToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BeendeFluiganimationToolStripMenuItem.Click
-        ToolStripButton4_Click(sender, e)
     End Sub
 
 End Class
