@@ -40,9 +40,9 @@ Public Class IMUTemperatur
                SatzArray = Split(akt_Satz, ",")
                ' Field 2 is in milliseconds; 125000 becomes 125 seconds.
                ZwZeitWerte(i) = SecToTime(Val(SatzArray(2)) / 1000)
-               ' Rounded to whole degrees, e.g. 44.5 becomes 44; a line with fewer than 64 fields
+               ' Rounded to whole degrees, e.g. 44.5 becomes 44; a line with fewer than 43 fields
                ' jumps to Catch.
-               ZwTemperaturWerte(i) = Val(SatzArray(63))
+               ZwTemperaturWerte(i) = Val(SatzArray(42))
                IMUTemp.Series(0).Points.AddXY(ZwZeitWerte(i), ZwTemperaturWerte(i))
                ' The same limit at every time value draws a flat line.
                ZwWarnungOWerte(i) = Val(var_maxIMUTemperaturW1)  ' Warngrenze der IMU-Temperatur
