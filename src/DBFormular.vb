@@ -80,6 +80,7 @@ Public Class DBFormular
             Next
 
             recordsChanged = sqlCmd.ExecuteNonQuery
+            Haubtansicht.ViewDS.Text = "vorhanden"
 
         Catch ex As Exception
             Debug.WriteLine(ex.Message)
@@ -87,6 +88,7 @@ Public Class DBFormular
             ' message.
             If InStr(ex.Message, "Prim") Then
                 MessageBox.Show("Diese Flugdaten wurden bereits in die Datenbank aufgenommen!" + Chr(13) + Chr(10) + "Doppelte Einträge sind nicht zulässig.", "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                Haubtansicht.ViewDS.Text = "vorhanden"
             Else
                 Haubtansicht.ViewDS.Text = "offen"
                 MessageBox.Show(ex.Message)
@@ -94,7 +96,6 @@ Public Class DBFormular
         End Try
 
         dbCon.Close()
-        Haubtansicht.ViewDS.Text = "vorhanden"
 
         ' recordsChanged stays 0 when the insert throws, so the form stays open and no image is
         ' written.
@@ -103,7 +104,10 @@ Public Class DBFormular
             ' map, Image is Nothing, the error is swallowed, and the form still closes.
             Try
                 'pfad Name für Bild zum Upload - PNG Ausschnitt
-                PictureBox1.Image.Save(MAPpfad + TextBox4.Text + ".PNG", ImageFormat.Png)
+                ' Written through File, so the path resolves like the program's other file paths.
+                Dim Bild As New MemoryStream
+                PictureBox1.Image.Save(Bild, ImageFormat.Png)
+                File.WriteAllBytes(MAPpfad + TextBox4.Text + ".PNG", Bild.ToArray())
                 MessageBox.Show(Text:="Neuer Datensatz und MAP-Bild erfolgreich gespeichert!", caption:="Neuer Datensatz", buttons:=MessageBoxButtons.OK, icon:=MessageBoxIcon.Asterisk)
             Catch
             End Try

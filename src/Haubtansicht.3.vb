@@ -675,7 +675,7 @@ Partial Public Class Haubtansicht
     End Sub
 
     ''' <summary>
-    ''' "Vorhanden" disables manual data entry and skips the record check below. Any other text
+    ''' "vorhanden" disables manual data entry and skips the record check below. Any other text
     ''' enables the menu item only when records are loaded.
     ''' </summary>
     Private Sub ViewDS_TextChanged(sender As Object, e As EventArgs) Handles ViewDS.TextChanged
@@ -683,7 +683,7 @@ Partial Public Class Haubtansicht
 
         Select Case Vorhanden
 
-            Case "Vorhanden"
+            Case "vorhanden"
                 ManuelleDatenEinpflegenToolStripMenuItem.Enabled = False
                 Exit Sub
 

@@ -2356,23 +2356,146 @@ Partial Public Class LogAnalyzerMatrice100DataSet
 End Class
 
 Namespace LogAnalyzerMatrice100DataSetTableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true),  _
+     Global.System.ComponentModel.DataObjectAttribute(true),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
     Partial Public Class tblManuellTableAdapter
         Inherits Global.System.ComponentModel.Component
-        Public Property ClearBeforeFill As Boolean
-        Public Function Fill(ByVal dataTable As LogAnalyzerMatrice100DataSet.tblManuellDataTable) As Integer
-            Return 0
+        
+        Private _adapter As OleDb.OleDbDataAdapter
+        
+        Private _connection As OleDb.OleDbConnection
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Friend ReadOnly Property Adapter() As OleDb.OleDbDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend ReadOnly Property Connection() As OleDb.OleDbConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me.InitConnection
+                End If
+                Return Me._connection
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ClearBeforeFill() As Boolean
+        
+        '''<summary>
+        '''Reads the whole table; writes changed rows back by ID and deletes deleted rows by ID.
+        '''</summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitAdapter()
+            Dim columns() As String = {"Flugkennung", "FlugOrt", "AEStatus", "AENr", "Aufstiegsgrund", "Wetter", "KopterSNr", "Pilot", "VorName", "NachName", "WohnOrt", "Windstaerke", "Baro", "Umgebung", "Eingang", "Besonderheit", "Probleme", "Bemerkung", "AnzahlDS", "FlugDatum", "FlugUhrzeit", "LogPfad", "LogName", "BildPfadName", "maxDistance", "maxHoehe", "maxSpeed", "maxSats", "FlugDauer", "FlugStrecke", "HPLatitude", "HPLongitude", "DatConVer", "LogAnalVer", "FollowMe", "HotPoint", "GoHome", "WayPoint", "FirmWare", "problRC", "problTempAkku", "problTempIMU"}
+            Me._adapter = New OleDb.OleDbDataAdapter()
+            Me._adapter.SelectCommand = New OleDb.OleDbCommand()
+            Me._adapter.SelectCommand.Connection = Me.Connection
+            Me._adapter.SelectCommand.CommandText = "SELECT * FROM tblManuell"
+            Me._adapter.DeleteCommand = New OleDb.OleDbCommand()
+            Me._adapter.DeleteCommand.Connection = Me.Connection
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM tblManuell WHERE (ID = ?)"
+            Me._adapter.DeleteCommand.Parameters.Add(New OleDb.OleDbParameter() With {.ParameterName = "Original_ID", .SourceColumn = "ID", .SourceVersion = Global.System.Data.DataRowVersion.Original})
+            Me._adapter.UpdateCommand = New OleDb.OleDbCommand()
+            Me._adapter.UpdateCommand.Connection = Me.Connection
+            Me._adapter.UpdateCommand.CommandText = "UPDATE tblManuell SET " & String.Join(" = ?, ", columns) & " = ? WHERE (ID = ?)"
+            For Each column As String In columns
+                Me._adapter.UpdateCommand.Parameters.Add(New OleDb.OleDbParameter() With {.ParameterName = column, .SourceColumn = column})
+            Next
+            Me._adapter.UpdateCommand.Parameters.Add(New OleDb.OleDbParameter() With {.ParameterName = "Original_ID", .SourceColumn = "ID", .SourceVersion = Global.System.Data.DataRowVersion.Original})
+        End Sub
+        
+        '''<summary>
+        '''The database file DBFormular writes: LogAnalyzerMatrice100.accdb beside the program.
+        '''</summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitConnection()
+            Me._connection = New OleDb.OleDbConnection()
+            Me._connection.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Global.System.IO.Path.Combine(Global.System.Windows.Forms.Application.StartupPath, "LogAnalyzerMatrice100.accdb") & ";"
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Overridable Function Fill(ByVal dataTable As LogAnalyzerMatrice100DataSet.tblManuellDataTable) As Integer
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Overridable Function Update(ByVal dataTable As LogAnalyzerMatrice100DataSet.tblManuellDataTable) As Integer
+            Return Me.Adapter.Update(dataTable)
         End Function
     End Class
+    
+    '''<summary>
+    '''TableAdapterManager is used to coordinate TableAdapters in the dataset to enable Hierarchical Update scenarios
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapterManager")>  _
     Partial Public Class TableAdapterManager
         Inherits Global.System.ComponentModel.Component
-        Public Property BackupDataSetBeforeUpdate As Boolean
-        Public Property tblManuellTableAdapter As tblManuellTableAdapter
-        Public Property UpdateOrder As UpdateOrderOption
-        Public Function UpdateAll(ByVal dataSet As LogAnalyzerMatrice100DataSet) As Integer
-            Return 0
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property UpdateOrder() As UpdateOrderOption
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property tblManuellTableAdapter() As tblManuellTableAdapter
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property BackupDataSetBeforeUpdate() As Boolean
+        
+        '''<summary>
+        '''Update all changes to the dataset. The one table writes its changed and deleted rows.
+        '''</summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overridable Function UpdateAll(ByVal dataSet As LogAnalyzerMatrice100DataSet) As Integer
+            If (dataSet.HasChanges = false) Then
+                Return 0
+            End If
+            Return Me.tblManuellTableAdapter.Update(dataSet.tblManuell)
         End Function
+        
+        '''<summary>
+        '''Update Order Option
+        '''</summary>
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Enum UpdateOrderOption
+            
             InsertUpdateDelete = 0
+            
             UpdateInsertDelete = 1
         End Enum
     End Class

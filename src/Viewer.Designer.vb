@@ -843,7 +843,7 @@ Partial Class Viewer
         Me.TblManuellBindingNavigator.BackColor = System.Drawing.Color.DimGray
         Me.TblManuellBindingNavigator.BindingSource = Me.TblManuellBindingSource
         Me.TblManuellBindingNavigator.CountItem = Me.BindingNavigatorCountItem
-        Me.TblManuellBindingNavigator.DeleteItem = Me.BindingNavigatorDeleteItem
+        Me.TblManuellBindingNavigator.DeleteItem = Nothing
         Me.TblManuellBindingNavigator.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.TblManuellBindingNavigator.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
         Me.TblManuellBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripLabel3, Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.ToolStripLabel2, Me.BindingNavigatorSeparator2, Me.BindingNavigatorDeleteItem, Me.TblManuellBindingNavigatorSaveItem, Me.ToolStripSeparator1, Me.ToolStripLabel4, Me.ToolStripLabel1, Me.ToolStripTextBox1, Me.ToolStripLabel6, Me.ToolStripLabel7, Me.ToolStripLabel10, Me.ToolStripSeparator5, Me.ToolStripLabel11, Me.ToolStripButton2, Me.ToolStripButton3, Me.ToolStripButton4, Me.ToolStripButton5, Me.ToolStripLabel9, Me.ToolStripSeparator2, Me.ToolStripDropDownButton1, Me.SUIN, Me.ToolStripLabel8, Me.ToolStripSeparator3, Me.ToolStripLabel12, Me.ToolStripLabel5, Me.ToolStripButton6, Me.ToolStripLabel13, Me.ToolStripButton1})

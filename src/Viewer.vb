@@ -294,6 +294,8 @@ Partial Public Class Viewer
     ''' </summary>
     Private Sub BindingNavigatorDeleteItem_Click_1(sender As Object, e As EventArgs) Handles BindingNavigatorDeleteItem.Click
 
+        ' The row is removed here, not by the navigator, whose own delete would run after this save.
+        If TblManuellBindingSource.Count > 0 Then TblManuellBindingSource.RemoveCurrent()
         TblManuellBindingNavigatorSaveItem.PerformClick()
 
         ToolStripTextBox1.Text = db_Kennung
@@ -392,7 +394,7 @@ Partial Public Class Viewer
 
     End Sub
 
-    Private Sub ToolStripButton6_Click_1(sender As Object, e As EventArgs)
+    Private Sub ToolStripButton6_Click_1(sender As Object, e As EventArgs) Handles ToolStripButton6.Click
 
         ' The check state is flipped here in code, and the masking below follows the new state.
         ToolStripButton6.Checked = Not ToolStripButton6.Checked
@@ -416,6 +418,35 @@ Partial Public Class Viewer
 
         End Select
 
+    End Sub
+
+    Private Sub Viewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        'Loads the data into the table "LogAnalyzerMatrice100DataSet.tblManuell".
+        Me.TblManuellTableAdapter.Fill(Me.LogAnalyzerMatrice100DataSet.tblManuell)
+    End Sub
+
+    Private Sub TblManuellBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles TblManuellBindingNavigatorSaveItem.Click
+        Me.Validate()
+        Me.TblManuellBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.LogAnalyzerMatrice100DataSet)
+    End Sub
+
+    Private Sub BildPfadNameTextBox_TextChanged(sender As Object, e As EventArgs) Handles BildPfadNameTextBox.TextChanged
+        ' Shows the map image DBFormular saved at this path, or the placeholder when there is none.
+        If FileExists(BildPfadNameTextBox.Text) Then
+            PictureBox1.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(BildPfadNameTextBox.Text)))
+        Else
+            PictureBox1.Image = My.Resources.NoMapFoundMatrice
+        End If
+    End Sub
+
+    Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
+        Process.Start(LinkLabel1.Text)
+    End Sub
+
+    Private Sub ToolStripTextBox1_Click(sender As Object, e As EventArgs) Handles ToolStripTextBox1.Click
+        ' Selects the search text so that the next entry replaces it.
+        ToolStripTextBox1.SelectAll()
     End Sub
 
 End Class
