@@ -10,6 +10,7 @@ Public Class DatenbankTests
         Directory.CreateDirectory(Karten)
         MAPpfad = Karten & "\"
         Gui.Meldungen.Clear()
+        var_Existenzpruefung = "TRUE"
     End Sub
 
     ''' <summary>DBFormular über die Werkzeugleiste: Karte holen, dann "Neue Daten in DB schreiben".</summary>
