@@ -899,12 +899,12 @@ Module Analyse
 
                         '###############################################################################################################################################################################################
                         'Distanz HomePoint überschritten
-                        If Val(CSV(56)) > Val(var_maxDistanceHP) And Val(CSV(56)) > 1 Then
+                        If Distanz > Val(var_maxDistanceHP) And Distanz > 1 Then
                             If DistanzStart = "" Then
                                 DistanzStart = Stoppuhr
-                                TempMaxDistanz = Val(CSV(56))
+                                TempMaxDistanz = Distanz
                             End If
-                            If Val(CSV(56)) > TempMaxDistanz Then TempMaxDistanz = Val(CSV(56))
+                            If Distanz > TempMaxDistanz Then TempMaxDistanz = Distanz
                         ElseIf DistanzStart <> "" Then
                             DistanzEnde = Stoppuhr
                         End If

@@ -537,6 +537,71 @@ Module Module1
     End Sub
 
     Public Sub SchnellanalyseDurchführen()
+        'Alle Datensätze nach Auffälligkeiten durchsuchen und das Ergebnis in die Labels der Schnellanalyse schreiben
+        Dim CSV() As String
+        Dim MaxDistanz As Double = 0
+        Dim MaxHoehe As Double = 0
+        'Stickbewegungen: vorwärts, rückwärts, rechts, links, Drehung, Steigen/Sinken
+        Dim Anzahl(5) As Integer
+        Dim Vorher(5) As Boolean
+
+        With Schnellanalyse
+            Dim Zellen() As Label = {.Label29, .Label30, .Label31, .Label177, .Label176, .Label175}
+            For Each Merker As Label In {.Label36, .Label29, .Label30, .Label31, .Label177, .Label176, .Label175, .Label157, .Label39, .Label34, .Label88, .Label35, .Label96, .Label92, .Label38, .Label42, .Label50, .Label122, .Label33}
+                Merker.Text = "NEIN"
+            Next
+
+            For n As Long = 1 To AnzahlDatensaetze
+                If LogZeilen(n) <> "" Then
+                    CSV = Split(LogZeilen(n), ",")
+
+                    If Val(CSV(36)) > MaxDistanz Then MaxDistanz = Val(CSV(36))
+                    If Val(CSV(10)) > MaxHoehe Then MaxHoehe = Val(CSV(10))
+
+                    'Gesamtspannung und Zellen 1-6 (Spalten 55-60), wie bei Lab_totalVolt und Lab_VoltN
+                    If Val(CSV(62)) > 0 And Val(CSV(62)) < Val(var_minZellspannung) + 3 Then .Label36.Text = "JA"
+                    For z As Integer = 0 To 5
+                        If Val(CSV(55 + z)) > 0 And Val(CSV(55 + z)) < Val(var_minZellspannung) Then Zellen(z).Text = "JA"
+                    Next
+
+                    If CSV(37) = "" Or CSV(38) = "" Then .Label157.Text = "JA"
+                    If Val(CSV(23)) > 0 And (Val(CSV(23)) < Val(var_MagnetfeldFehlerW1) Or Val(CSV(23)) > Val(var_MagnetfeldFehlerW2)) Then .Label39.Text = "JA"
+                    If Val(CSV(26)) > Val(var_maxSinkgeschwindigkeit) Then .Label34.Text = "JA"
+
+                    'Akkutemperatur, die Bereiche von Lab_batteryTemp
+                    Dim Temp As Double = Val(CSV(63))
+                    If Temp >= Val(var_maxAkkutemperaturW3) And Temp <= Val(var_maxAkkutemperaturW4) Then .Label88.Text = "JA"
+                    If Temp >= Val(var_maxAkkutemperaturW1) And Temp <= Val(var_maxAkkutemperaturW2) Then .Label35.Text = "JA"
+                    If Temp > Val(var_maxAkkutemperaturK2) Then .Label96.Text = "JA"
+                    If Temp > 0 And Temp < Val(var_maxAkkutemperaturK1) Then .Label92.Text = "JA"
+
+                    If Val(CSV(64)) >= Val(var_maxZellspannungsunterschiedK1) Then .Label38.Text = "JA"
+                    If Val(CSV(2)) > 0 And CSV(48) <> "Connected" Then .Label42.Text = "JA"
+                    If Val(CSV(42)) >= Val(var_maxIMUTemperaturW1) And Val(CSV(42)) <= Val(var_maxIMUTemperaturW2) Then .Label50.Text = "JA"
+                    If Val(CSV(5)) > 1 And Val(CSV(5)) < Val(var_minSatelliten) Then .Label33.Text = "JA"
+
+                    'CSC: beide Stickmuster wie in Analyse (Aileron 51, Elevator 52, Rudder 53, Throttle 54)
+                    If (Val(CSV(54)) < -9000 And Val(CSV(53)) > 9000 And Val(CSV(52)) < -9000 And Val(CSV(51)) > 9000) Or (Val(CSV(52)) < -9000 And Val(CSV(54)) < -9000 And Val(CSV(53)) < -9000 And Val(CSV(51)) < -9000) Then .Label122.Text = "JA"
+
+                    'Eine Stickbewegung ist eine Folge von Zeilen, in denen der Stick aus der Mitte steht
+                    Dim Jetzt() As Boolean = {Val(CSV(52)) > 0, Val(CSV(52)) < 0, Val(CSV(51)) > 0, Val(CSV(51)) < 0, Val(CSV(53)) <> 0, Val(CSV(54)) <> 0}
+                    For s As Integer = 0 To 5
+                        If Jetzt(s) And Not Vorher(s) Then Anzahl(s) += 1
+                    Next
+                    Vorher = Jetzt
+                End If
+            Next
+
+            'Str schreibt unabhängig von der Ländereinstellung einen Punkt, so liest Val den Wert zurück
+            .Label55.Text = Trim(Str(MaxDistanz))
+            .Label54.Text = Trim(Str(MaxHoehe))
+            .Label153.Text = Anzahl(0)
+            .Label98.Text = Anzahl(1)
+            .Label100.Text = Anzahl(2)
+            .Label102.Text = Anzahl(3)
+            .Label103.Text = Anzahl(4)
+            .Label104.Text = Anzahl(5)
+        End With
     End Sub
 
     Public Sub UpdateCheck()

@@ -1,0 +1,95 @@
+Imports System.Text.RegularExpressions
+
+Public Class BerichtTests
+
+    Private Shared Function Bericht() As String
+        Return Forms.Berichtanzeige.Bericht.Text
+    End Function
+
+    <Fact>
+    Public Sub MenueBerichtZeigtStartHoehenblockSticksUndRecordEnde()
+        Gui.Run(Sub()
+                    Gui.LadeLog("Flug1.csv")
+                    Forms.Haubtansicht.BerichtToolStripMenuItem.PerformClick()
+                    Assert.True(Forms.Berichtanzeige.Visible)
+                    Dim Text = Bericht()
+                    Dim Start = Text.Substring(Text.IndexOf("Flug-Start"), 400)
+                    For Each Zeile In {"gefundene Satelliten     :  9 SAT's", "gesetzter HP Longitude   :  8.500000", "gesetzter HP Latitude    :  50.100000", "Akkutemperatur           :  30.0 °C"}
+                        Assert.Contains(Zeile, Start)
+                    Next
+                    Assert.Contains("Flughöhe > Limit (900 m )" & vbCrLf & Space(35) & "00:15 - 00:18", Text)
+                    Assert.Contains("hoechste Height (m)         : " & Format(950, "###0.00"), Text)
+                    For Each Stick In {"00:08  Vorwärts-Flug", "00:11  Rückwärts-Flug", "00:13  Rechts-Flug"}
+                        Assert.Contains(Stick, Text)
+                    Next
+                    Dim Ende = Text.Substring(Text.IndexOf("RECORD-ENDE"))
+                    For Each Zeile In {"00:35   (mm:ss)", "akt. Longitude           :  8.503500", "maximale Entfernung zum HP   : 420m", "gesamte Flugstrecke          : 525m", "maximale erreichte Flughöhe  : 950m"}
+                        Assert.Contains(Zeile, Ende)
+                    Next
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub VertraulichMaskiertKoordinaten_WerkzeugleisteErsetztFruherenBericht()
+        Try
+            Gui.Run(Sub()
+                        Gui.LadeLog("Flug1.csv")
+                        Forms.Haubtansicht.Chk_vertraulich.Checked = True
+                        Forms.Haubtansicht.ToolStripButton23.PerformClick()
+                        Forms.Haubtansicht.ToolStripButton23.PerformClick()
+                        Dim Text = Bericht()
+                        Assert.Single(Regex.Matches(Text, "Flug-Start"))
+                        Assert.Contains("akt. Longitude           :  #.##########", Text)
+                        Assert.DoesNotContain("8.50", Text)
+                        Assert.DoesNotContain("50.10", Text)
+                    End Sub)
+        Finally
+            Gui.Run(Sub() Forms.Haubtansicht.Chk_vertraulich.Checked = False)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub EntfernungZumHomePointUeberLimitLiestDistanceHP()
+        Gui.Run(Sub()
+                    Gui.LadeLog(SchnellanalyseTests.Abwandlung("WeitWeg", 20, 22, "1500.0", 36))
+                    Forms.Haubtansicht.BerichtToolStripMenuItem.PerformClick()
+                    Dim Text = Bericht()
+                    Assert.Contains("Entfernung zum HomePoint > Limit (1000 m )" & vbCrLf & Space(35) & "00:15 - 00:18", Text)
+                    Assert.Contains("hoechste Distance (m)       : " & Format(1500, "###0.00"), Text)
+                    Assert.Contains("maximale Flugobjektentfernung wurde um 500 Meter", Text)
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DruckenSchreibtBerichtAlsPdf()
+        Dim Ordner = If(Environment.GetEnvironmentVariable("CUPS_PDF_OUT"), "/tmp/cups-pdf-out")
+        Dim Beginn = Date.Now.AddSeconds(-1)
+        Dim Text As String = ""
+        Gui.Run(Sub()
+                    Gui.LadeLog("Flug1.csv")
+                    Forms.Haubtansicht.BerichtToolStripMenuItem.PerformClick()
+                    Text = Bericht()
+                    Forms.Berichtanzeige.Button1.PerformClick()
+                End Sub)
+        Dim Bis = Date.Now.AddSeconds(60)
+        Do While Ausgabe("lpstat", "-o PDF") <> "" And Date.Now < Bis
+            Threading.Thread.Sleep(250)
+        Loop
+        Dim Pdf = New DirectoryInfo(Ordner).GetFiles("*.pdf").Where(Function(f) f.LastWriteTime >= Beginn).OrderBy(Function(f) f.LastWriteTime).Last()
+        Dim Gedruckt = Regex.Replace(Ausgabe("pdftotext", "-layout """ & Pdf.FullName & """ -"), "\s+", " ")
+        Assert.Contains("Tiefenanalyse", Gedruckt)
+        ' Mono zeichnet Display-Einheiten auf dem Drucker als Punkte: die letzten Zeilen jeder Seite fallen unter den Rand,
+        ' darum nur Zeilen aus dem oberen Teil der Seiten 1 bis 3
+        For Each Zeile In Text.Split({vbCrLf}, StringSplitOptions.None).Where(Function(z) {"BASISDATEN", "Flug-Start", "Vorwärts-Flug", "RECORD-ENDE", "maximale erreichte", "Ende der Tiefenanalyse"}.Any(Function(w) z.Contains(w)))
+            Assert.Contains(Regex.Replace(Zeile, "\s+", " ").Trim(), Gedruckt)
+        Next
+    End Sub
+
+    Private Shared Function Ausgabe(Programm As String, Argumente As String) As String
+        Dim p = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo(Programm, Argumente) With {.UseShellExecute = False, .RedirectStandardOutput = True, .StandardOutputEncoding = Text.Encoding.UTF8})
+        Dim Inhalt = p.StandardOutput.ReadToEnd()
+        p.WaitForExit()
+        Return Inhalt
+    End Function
+
+End Class
