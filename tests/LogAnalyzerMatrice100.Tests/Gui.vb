@@ -31,6 +31,7 @@ Friend Module Gui
                                           a()
                                       Next
                                   End Sub)
+            AddHandler AppDomain.CurrentDomain.DomainUnload, AddressOf Aufraeumen
             UiThread.SetApartmentState(ApartmentState.STA)
             UiThread.IsBackground = True
             UiThread.Start()
@@ -59,6 +60,23 @@ Friend Module Gui
         db_LadenAusDB = True
         Forms.Haubtansicht.ToolStripButton1.PerformClick()
         Application.DoEvents()
+    End Sub
+
+    ''' <summary>
+    ''' Disposes the windows left at the end (e.g. the hidden Viewer that the existence check makes
+    ''' anew), so that Mono does not finalize them while it unloads the tests.
+    ''' </summary>
+    Private Sub Aufraeumen(sender As Object, e As EventArgs)
+        Run(Sub()
+                Dim Fenster = Application.OpenForms.Cast(Of Form).ToList()
+                For Each fi In Forms.GetType().GetFields()
+                    Dim f = TryCast(fi.GetValue(Forms), Form)
+                    If f IsNot Nothing Then Fenster.Add(f)
+                Next
+                For Each f In Fenster.Distinct()
+                    If Not f.IsDisposed Then f.Dispose()
+                Next
+            End Sub)
     End Sub
 
     Private Sub Waechter_Tick(sender As Object, e As EventArgs) Handles Waechter.Tick
