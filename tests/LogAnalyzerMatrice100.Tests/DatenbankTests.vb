@@ -93,7 +93,7 @@ Public Class DatenbankTests
                     Forms.Viewer.Show()
                     Forms.Viewer.Button3.PerformClick()
                     Assert.Contains("Logdatei wirklich einlesen?", Gui.Meldungen)
-                    Assert.Equal(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "Flug1.csv"), Forms.Haubtansicht.ToolStripStatusLabel1.Text)
+                    Assert.Equal(Gui.Datenpfad("Flug1.csv"), Forms.Haubtansicht.ToolStripStatusLabel1.Text)
                     Assert.Equal("vorhanden", Forms.Haubtansicht.ViewDS.Text)
                 End Sub)
     End Sub

@@ -16,7 +16,7 @@ Public Class ExportTests
 
     ''' <summary>Die Zeilen der Datei mit Koordinaten, in Zeilenfolge.</summary>
     Private Shared Function MitKoordinaten(ByVal Datei As String) As List(Of String())
-        Return File.ReadAllLines(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", Datei)).Skip(1).Select(Function(z) z.Split(","c)).Where(Function(f) f(3) <> "").ToList()
+        Return File.ReadAllLines(Gui.Datenpfad(Datei)).Skip(1).Select(Function(z) z.Split(","c)).Where(Function(f) f(3) <> "").ToList()
     End Function
 
     ''' <summary>Lädt das Log und exportiert es über den Menüpunkt; gibt den Inhalt der geschriebenen Datei.</summary>

@@ -52,9 +52,14 @@ Friend Module Gui
         If Fehler IsNot Nothing Then Throw New Exception(Fehler.ToString(), Fehler)
     End Sub
 
+    ''' <summary>The path of a file of tests/Data beside the tests.</summary>
+    Public Function Datenpfad(ByVal Datei As String) As String
+        Return Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", Datei)
+    End Function
+
     ''' <summary>Loads a log of tests/Data through the program's own load path, as the database viewer drives it.</summary>
     Public Sub LadeLog(ByVal Datei As String)
-        Dim Pfad As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", Datei)
+        Dim Pfad As String = Datenpfad(Datei)
         Forms.Haubtansicht.Show()
         Forms.Haubtansicht.ToolStripButton1.Tag = Pfad
         db_LadenAusDB = True

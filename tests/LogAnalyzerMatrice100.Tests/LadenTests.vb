@@ -71,7 +71,7 @@ Public Class LadenTests
                     Assert.True(Gesehen)
                     Assert.Contains("Ungültiges Dateiformat!", Gui.Meldungen.Single())
                     Assert.False(Forms.Haubtansicht.Chk_vertraulich.Enabled)
-                    Assert.Equal(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "Flug1.csv"), Logfile)
+                    Assert.Equal(Gui.Datenpfad("Flug1.csv"), Logfile)
                 End Sub)
         File.Delete(Datei)
     End Sub

@@ -2,7 +2,7 @@ Public Class SchnellanalyseTests
 
     ''' <summary>Schreibt Flug1.csv als Temp-Datei, in den Datenzeilen Von..Bis stehen die Spalten auf Wert.</summary>
     Friend Shared Function Abwandlung(Name As String, Von As Integer, Bis As Integer, Wert As String, ParamArray Spalten() As Integer) As String
-        Dim Zeilen = File.ReadAllLines(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "Flug1.csv"))
+        Dim Zeilen = File.ReadAllLines(Gui.Datenpfad("Flug1.csv"))
         For i = Von To Bis
             Dim Felder = Zeilen(i).Split(","c)
             For Each s In Spalten

@@ -22,7 +22,7 @@ Public Class StatistikTests
 
     <Fact>
     Public Sub StatistikFensterZeigenJedeLogZeileZuIhrerZeitMitGrenzlinien()
-        Dim Zeilen = File.ReadAllLines(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "Flug1.csv")).Skip(1).Select(Function(z) z.Split(","c)).ToList()
+        Dim Zeilen = File.ReadAllLines(Gui.Datenpfad("Flug1.csv")).Skip(1).Select(Function(z) z.Split(","c)).ToList()
         Gui.Run(Sub()
                     Gui.LadeLog("Flug1.csv")
                     Dim h = Forms.Haubtansicht

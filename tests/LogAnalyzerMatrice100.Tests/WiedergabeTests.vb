@@ -19,7 +19,7 @@ Public Class WiedergabeTests
         Gui.Run(Sub()
                     Dim h = Geladen()
                     h.HScrollBar1.Value = 25
-                    Dim Feld = File.ReadAllLines(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "Flug1.csv"))(25).Split(","c)
+                    Dim Feld = File.ReadAllLines(Gui.Datenpfad("Flug1.csv"))(25).Split(","c)
                     Dim Namen = LabelNamen.Split(" "c)
                     For i = 0 To 74
                         If Namen(i) <> "-" Then Assert.True(Feld(i) = h.Controls.Find("Lab_" & Namen(i), True)(0).Text, "Spalte " & i)
