@@ -108,6 +108,9 @@ Public Class Berichtanzeige
     Private Sub PrintDocument1_PrintPage(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage ' Seitendruck
 
         Try
+            ' Windows zeichnet auf dem Drucker in 1/100 Zoll wie MarginBounds; Mono zeichnet Text in Punkten und
+            ' übergeht PageUnit, nur eine Skalierung (72/100) bringt ihn dort auf dasselbe Maß
+            If Type.GetType("Mono.Runtime") IsNot Nothing Then e.Graphics.Transform = New Drawing2D.Matrix(0.72, 0, 0, 0.72, 0, 0)
             ' e.MarginBounds.Top  sind auch noch Bereiche für Kopf etc. abzuziehen ... 90 Ränder so klein wie möglich halten!!
             Dim intY As Integer = e.MarginBounds.Top
             Dim x As Integer = 90

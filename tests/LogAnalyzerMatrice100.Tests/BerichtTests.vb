@@ -66,7 +66,8 @@ Public Class BerichtTests
         Dim Beginn = Date.Now.AddSeconds(-1)
         Dim Text As String = ""
         Gui.Run(Sub()
-                    Gui.LadeLog("Flug1.csv")
+                    ' eine Kopie unter kurzem Pfad, damit auch die Zeile mit dem Logpfad auf das Blatt passt
+                    Gui.LadeLog(SchnellanalyseTests.Abwandlung("Druck", 1, 0, ""))
                     Forms.Haubtansicht.BerichtToolStripMenuItem.PerformClick()
                     Text = Bericht()
                     Forms.Berichtanzeige.Button1.PerformClick()
@@ -76,12 +77,14 @@ Public Class BerichtTests
             Threading.Thread.Sleep(250)
         Loop
         Dim Pdf = New DirectoryInfo(Ordner).GetFiles("*.pdf").Where(Function(f) f.LastWriteTime >= Beginn).OrderBy(Function(f) f.LastWriteTime).Last()
-        Dim Gedruckt = Regex.Replace(Ausgabe("pdftotext", "-layout """ & Pdf.FullName & """ -"), "\s+", " ")
+        Dim Gedruckt = Regex.Replace(Ausgabe("pdftotext", "-layout """ & Pdf.FullName & """ -").Replace("ﬀ", "ff").Replace("ﬁ", "fi").Replace("ﬂ", "fl"), "\s+", " ")
         Assert.Contains("Tiefenanalyse", Gedruckt)
-        ' Mono zeichnet Display-Einheiten auf dem Drucker als Punkte: die letzten Zeilen jeder Seite fallen unter den Rand,
-        ' darum nur Zeilen aus dem oberen Teil der Seiten 1 bis 3
-        For Each Zeile In Text.Split({vbCrLf}, StringSplitOptions.None).Where(Function(z) {"BASISDATEN", "Flug-Start", "Vorwärts-Flug", "RECORD-ENDE", "maximale erreichte", "Ende der Tiefenanalyse"}.Any(Function(w) z.Contains(w)))
-            Assert.Contains(Regex.Replace(Zeile, "\s+", " ").Trim(), Gedruckt)
+        ' jede Zeile des Berichts vollständig und in ihrer Reihenfolge, über alle Seitenenden hinweg (pdftotext gibt ff/fi/fl als Ligaturen)
+        Dim Stelle = 0
+        For Each Zeile In Text.Split({vbCrLf}, StringSplitOptions.None).Select(Function(z) Regex.Replace(z, "\s+", " ").Trim()).Where(Function(z) z <> "")
+            Dim Gefunden = Gedruckt.IndexOf(Zeile, Stelle, StringComparison.Ordinal)
+            Assert.True(Gefunden >= 0, "fehlt: " & Zeile)
+            Stelle = Gefunden + Zeile.Length
         Next
     End Sub
 
