@@ -51,9 +51,9 @@ Public Class Geschwindigkeit
 
                     XTimeData(Count) = SecToTime(Val(SatzArray(2)) / 1000)
 
-                    ' Field 27 feeds the up/down chart, 25 the east chart and 24 the north chart.
+                    ' Field 26 (Vel:D) feeds the up/down chart, 25 the east chart and 24 the north chart.
                     ' Val gives 0 for non-numeric text, so such a field plots as 0.
-                    XAxisData1(Count) = CType(Val(SatzArray(27)), Single) 'Speed1
+                    XAxisData1(Count) = CType(Val(SatzArray(26)), Single) 'Speed1
                     Speed1.Series(0).Points.AddXY(Y1TimeData(Count), XAxisData1(Count))
 
                     YAxisData2(Count) = CType(Val(SatzArray(25)), Single) 'Speed2

@@ -249,7 +249,7 @@ Partial Public Class Haubtansicht
             KLMtext = KLMtext & "<name>GPS LogAnalyzer MAVIC</name>" + vbCrLf
             KLMtext = KLMtext & "<Snippet>Created " & DateTime.Text & "</Snippet>" + vbCrLf
             KLMtext = KLMtext & "<description>" + "Flugdatenkennung : " & Flugdatenkennung & "</description>" + vbCrLf
-            KLMtext = KLMtext & "<Style id='green'>" + vbCrLf
+            KLMtext = KLMtext & "<Style id='red'>" + vbCrLf
             KLMtext = KLMtext & "<LineStyle>" + vbCrLf
             KLMtext = KLMtext & "<color>ff0000ff</color>" + vbCrLf
             KLMtext = KLMtext & "<width>3</width>" + vbCrLf

@@ -117,10 +117,10 @@ Partial Public Class Haubtansicht
             AnzahlDatensaetze = UBound(sLines) - 1
 
             HScrollBar1.Minimum = 1                 'muss größer '0' sein
-            HScrollBar1.Maximum = AnzahlDatensaetze
+            ' The user reaches at most Maximum - LargeChange + 1 (LargeChange 50 below), so the last
+            ' record is the end of the bar. Code sets Value only up to AnzahlDatensaetze.
+            HScrollBar1.Maximum = AnzahlDatensaetze + 49
             HScrollBar1.SmallChange = 1
-            ' By dragging, the user reaches at most Maximum - LargeChange + 1, for example 951
-            ' with 1000 records. Setting Value in code can reach Maximum.
             HScrollBar1.LargeChange = 50
 
             Label111.Text = "0"
@@ -666,8 +666,9 @@ Partial Public Class Haubtansicht
     ''' header of LadeFlugdaten). Also fires when code sets Value.
     ''' </summary>
     Private Sub HScrollBar1_ValueChanged(sender As Object, e As EventArgs) Handles HScrollBar1.ValueChanged
-        ' Mono meldet schon das Setzen von Minimum im Designer; vor dem Laden gibt es keinen Datensatz
-        If AnzahlDatensaetze = 0 Then Exit Sub
+        ' Mono meldet schon das Setzen von Minimum im Designer; vor dem Laden gibt es keinen Datensatz.
+        ' Über dem letzten Datensatz steht die Scrollbar nur kurz, wenn Maximum beim Laden eines kürzeren Logs Value kappt
+        If AnzahlDatensaetze = 0 Or HScrollBar1.Value > AnzahlDatensaetze Then Exit Sub
         akt_Satz = sLines(HScrollBar1.Value)
         SatzArray = Split(akt_Satz, ",")
 

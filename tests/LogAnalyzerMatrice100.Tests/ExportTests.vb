@@ -41,6 +41,8 @@ Public Class ExportTests
                     Dim Kml = Exportiere("Flug1.csv", Forms.Haubtansicht.FlugdatenInKLMKonvertierenToolStripMenuItem, ".kml")
                     Dim Koordinaten = Kml.Split({"<coordinates>", "</coordinates>"}, StringSplitOptions.None)(1).Split({vbCrLf}, StringSplitOptions.RemoveEmptyEntries)
                     Assert.Equal(MitKoordinaten("Flug1.csv").Select(Function(f) f(3) & "," & f(4) & "," & f(10)), Koordinaten)
+                    ' die Linie trägt den Stil, den das Dokument festlegt
+                    Assert.Contains($"<Style id='{Regex.Match(Kml, "<styleUrl>#(.*)</styleUrl>").Groups(1).Value}'>", Kml)
                     Dim Gpx = Exportiere("Flug1.csv", Forms.Haubtansicht.FlugdatenInGPXKonvertierenToolStripMenuItem, ".gpx")
                     Assert.Equal(Erwartet("Flug1.csv"), TrackPunkte(Gpx))
                 End Sub)

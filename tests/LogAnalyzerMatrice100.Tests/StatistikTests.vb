@@ -38,7 +38,7 @@ Public Class StatistikTests
                         {Forms.StatistikEnergie.Energie, {Sp(62), Sp(55), Sp(56), Sp(57), Sp(58), Sp(59), Sp(60), Wert(6 * Val(var_minZellspannung)), Wert(Val(var_minZellspannung))}},
                         {Forms.StatistikWatt.WATT, {Sp(65)}},
                         {Forms.zellspannungsunterschied.ZSPUnterschied, {Sp(64), Wert(Val(var_maxZellspannungsunterschiedW1)), Wert(Val(var_maxZellspannungsunterschiedK1))}},
-                        {Forms.Geschwindigkeit.Speed1, {Sp(27)}}, {Forms.Geschwindigkeit.Speed2, {Sp(25)}}, {Forms.Geschwindigkeit.Speed3, {Sp(24)}},
+                        {Forms.Geschwindigkeit.Speed1, {Sp(26)}}, {Forms.Geschwindigkeit.Speed2, {Sp(25)}}, {Forms.Geschwindigkeit.Speed3, {Sp(24)}},
                         {Forms.STAT_SteuerungRC.AileronArea, {Sp(51)}}, {Forms.STAT_SteuerungRC.Elevatorarea, {Sp(52)}},
                         {Forms.STAT_SteuerungRC.RudderArea, {Sp(53)}}, {Forms.STAT_SteuerungRC.ThrottleArea, {Sp(54)}},
                         {Forms.STAT_RollPitchYaw.RollArea, {Sp(30)}}, {Forms.STAT_RollPitchYaw.PitchArea, {Sp(31)}}, {Forms.STAT_RollPitchYaw.YawArea, {Sp(32)}},

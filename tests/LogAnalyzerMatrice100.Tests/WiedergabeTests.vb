@@ -113,4 +113,23 @@ Public Class WiedergabeTests
                 End Sub)
     End Sub
 
+    <Fact>
+    Public Sub ScrollbarReichtBisZumLetztenDatensatz_KuerzeresLogDanachOhneFehler()
+        Dim Zeilen = File.ReadAllLines(Gui.Datenpfad("Flug1.csv"))
+        Dim Lang = Path.Combine(Path.GetTempPath(), "Lang.csv")
+        File.WriteAllText(Lang, String.Join(vbCrLf, {Zeilen(0)}.Concat(Enumerable.Repeat(Zeilen.Skip(1), 3).SelectMany(Function(z) z))) & vbCrLf)
+        Gui.Run(Sub()
+                    Dim h = Geladen()
+                    ' der Nutzer erreicht mit Maus und Pfeilen höchstens Maximum - LargeChange + 1
+                    Assert.Equal(AnzahlDatensaetze, h.HScrollBar1.Maximum - h.HScrollBar1.LargeChange + 1)
+                    h.HScrollBar1.Value = AnzahlDatensaetze
+                    Assert.Equal(Zeilen(40).Split(","c)(0), h.Lab_Ticks.Text)
+                    ' weit hinten im langen Log, dann das kürzere laden: Maximum kappt Value über dessen Ende
+                    Gui.LadeLog(Lang)
+                    h.HScrollBar1.Value = 120
+                    Gui.LadeLog("Flug1.csv")
+                    Assert.Equal(1, h.HScrollBar1.Value)
+                End Sub)
+    End Sub
+
 End Class
