@@ -345,7 +345,7 @@ Partial Public Class Haubtansicht
     End Sub
 
     Private Sub FeedbackSendenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FeedbackSendenToolStripMenuItem.Click
-        System.Diagnostics.Process.Start("https://www.feedback.example/kontakte.php")
+        OeffneAdresse("https://www.feedback.example/kontakte.php")
     End Sub
 
     Private Sub NormalToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NormalToolStripMenuItem.Click

@@ -34,12 +34,12 @@ Public Class Info
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
-        Process.Start("https://www.flightlogs.example")
+        OeffneAdresse("https://www.flightlogs.example")
     End Sub
 
     Private Sub Startuppfad_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles Startuppfad.LinkClicked
-        ' Shell-starting a folder path opens it in Explorer.
-        Process.Start(Startuppfad.Text)
+        ' Opens the folder in the system's file manager (Explorer on Windows).
+        OeffneAdresse(Startuppfad.Text)
     End Sub
 
     ''' <summary>

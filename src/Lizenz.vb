@@ -2,8 +2,8 @@ Public Class Lizenz
 
     Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
 
-        ' Opens the address in the system's default browser through the shell.
-        Call System.Diagnostics.Process.Start("https://www.flightlog.example")
+        ' Opens the address in the system's default browser.
+        Call OeffneAdresse("https://www.flightlog.example")
 
     End Sub
 

@@ -604,6 +604,15 @@ Module Module1
         End With
     End Sub
 
+    Public Sub OeffneAdresse(ByVal Adresse As String)
+        'Internet-Adresse oder Ordner mit dem Programm des Systems öffnen: unter Windows über die Shell, sonst über xdg-open
+        If Environment.OSVersion.Platform = PlatformID.Win32NT Then
+            Process.Start(Adresse)
+        Else
+            Process.Start("xdg-open", """" & Adresse & """")
+        End If
+    End Sub
+
     Public Sub UpdateCheck()
         'Neueste Versionsnummer als Text von var_UpdatePfad (Internet-Adresse, file:// oder Dateipfad) mit PRG_Version vergleichen
         Dim Neueste As String

@@ -441,7 +441,7 @@ Partial Public Class Viewer
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
-        Process.Start(LinkLabel1.Text)
+        OeffneAdresse(LinkLabel1.Text)
     End Sub
 
     Private Sub ToolStripTextBox1_Click(sender As Object, e As EventArgs) Handles ToolStripTextBox1.Click

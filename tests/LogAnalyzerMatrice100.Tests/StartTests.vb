@@ -18,4 +18,29 @@ Public Class StartTests
                 End Sub)
     End Sub
 
+    <Fact>
+    Public Sub FeedbackSendenGibtDieAdresseAnXdgOpen()
+        ' ein xdg-open vorn im PATH schreibt auf, was es bekommt
+        Dim Ordner = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString())).FullName
+        Dim Protokoll = Path.Combine(Ordner, "aufrufe.txt")
+        File.WriteAllText(Path.Combine(Ordner, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$@"" >> """ & Protokoll & """" & vbLf)
+        Diagnostics.Process.Start("chmod", "+x """ & Path.Combine(Ordner, "xdg-open") & """").WaitForExit()
+        Dim Pfad = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", Ordner & ":" & Pfad)
+        Try
+            Gui.Run(Sub()
+                        Forms.Haubtansicht.Show()
+                        Forms.Haubtansicht.FeedbackSendenToolStripMenuItem.PerformClick()
+                    End Sub)
+            Dim Bis = Date.Now.AddSeconds(10)
+            Do Until File.Exists(Protokoll) Or Date.Now > Bis
+                Threading.Thread.Sleep(100)
+            Loop
+            Assert.Equal("https://www.feedback.example/kontakte.php", File.ReadAllText(Protokoll).Trim())
+        Finally
+            Environment.SetEnvironmentVariable("PATH", Pfad)
+            Directory.Delete(Ordner, True)
+        End Try
+    End Sub
+
 End Class
