@@ -94,6 +94,7 @@ Public Class Antrieb
                 Haubtansicht.HScrollBar1.Value = Haubtansicht.HScrollBar1.Value - 1
             End If
         End If
+        Haubtansicht.LiveFensterFuellen()
 
         ' Refresh display
         Me.Update()

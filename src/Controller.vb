@@ -14,6 +14,7 @@ Public Class Controller
         Else
             If Haubtansicht.HScrollBar1.Value > 1 Then Haubtansicht.HScrollBar1.Value = Haubtansicht.HScrollBar1.Value - 1
         End If
+        Haubtansicht.LiveFensterFuellen()
 
 
         Update()
@@ -33,6 +34,18 @@ Public Class Controller
             Me.Height = 320
             Me.Refresh()
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Shows a stick of the log (full deflection ±10000) in the bar and percentage label of its
+    ''' direction; the opposite direction shows 0.
+    ''' </summary>
+    Friend Sub ZeigeStick(ByVal Wert As String, ByVal Plus As ProgressBar, ByVal PlusProzent As Label, ByVal Minus As ProgressBar, ByVal MinusProzent As Label)
+        Dim Anteil As Double = Val(Wert) / 10000
+        Plus.Value = Math.Max(Anteil, 0) * Plus.Maximum
+        PlusProzent.Text = Format(Math.Max(Anteil, 0), "000.00%")
+        Minus.Value = Math.Max(-Anteil, 0) * Minus.Maximum
+        MinusProzent.Text = Format(Math.Max(-Anteil, 0), "000.00%")
     End Sub
 
     Private Sub Label446_TextChanged(sender As Object, e As EventArgs) Handles Label446.TextChanged

@@ -80,7 +80,7 @@ Public Class Energie
     End Sub
 
     Private Sub Energie_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-
+        Haubtansicht.LiveFensterFuellen()
     End Sub
 
     Private Sub Label166_Click(sender As Object, e As EventArgs) Handles Label166.Click

@@ -1,5 +1,9 @@
 Public Class FlugDiagramm
 
+    Private Sub FlugDiagramm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Haubtansicht.LiveFensterFuellen()
+    End Sub
+
     ' Play, Pause und Stop tun dasselbe wie die Werkzeugleiste des Hauptfensters (Buttons 3, 5, 4)
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         Haubtansicht.ToolStripButton3.PerformClick()

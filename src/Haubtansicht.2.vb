@@ -16,6 +16,7 @@ Partial Public Class Haubtansicht
     ''' </summary>
     Private Sub Lab_Volt2_TextChanged(sender As Object, e As EventArgs) Handles Lab_Volt2.TextChanged
         BigMap.Label14.Text = Lab_Volt2.Text
+        If Created Then Energie.Label198.Text = Lab_Volt2.Text
         If Val(Lab_Volt2.Text) > 0 Then
             If Val(Lab_Volt2.Text) < Val(var_minZellspannung) Then
                 Lab_Volt2.BackColor = Color.Red
@@ -38,6 +39,7 @@ Partial Public Class Haubtansicht
 
     Private Sub Lab_Volt3_TextChanged(sender As Object, e As EventArgs) Handles Lab_Volt3.TextChanged
         BigMap.Label16.Text = Lab_Volt3.Text
+        If Created Then Energie.Label196.Text = Lab_Volt3.Text
         If Val(Lab_Volt3.Text) > 0 Then
             If Val(Lab_Volt3.Text) < Val(var_minZellspannung) Then
                 Lab_Volt3.BackColor = Color.Red
@@ -87,15 +89,48 @@ Partial Public Class Haubtansicht
     End Sub
 
     Private Sub Lab_ControlThrottle_TextChanged(sender As Object, e As EventArgs) Handles Lab_ControlThrottle.TextChanged
-
+        Controller.ZeigeStick(Lab_ControlThrottle.Text, Controller.ProgressBar13, Controller.Label440, Controller.ProgressBar10, Controller.Label441)
+        Antrieb.Label132.Text = Lab_ControlThrottle.Text
     End Sub
 
     Private Sub Lab_ControlRudder_TextChanged(sender As Object, e As EventArgs) Handles Lab_ControlRudder.TextChanged
-
+        Controller.ZeigeStick(Lab_ControlRudder.Text, Controller.ProgressBar11, Controller.Label445, Controller.ProgressBar12, Controller.Label444)
+        Antrieb.Label33.Text = Lab_ControlRudder.Text
     End Sub
 
     Private Sub Lab_ControlAileron_TextChanged(sender As Object, e As EventArgs) Handles Lab_ControlAileron.TextChanged
+        Controller.ZeigeStick(Lab_ControlAileron.Text, Controller.ProgressBar6, Controller.Label446, Controller.ProgressBar7, Controller.Label447)
+        Antrieb.Label116.Text = Lab_ControlAileron.Text
+    End Sub
 
+    Private Sub Lab_ControlModeSwitch_TextChanged(sender As Object, e As EventArgs) Handles Lab_ControlModeSwitch.TextChanged
+        Controller.PMode.Text = Lab_ControlModeSwitch.Text
+        Antrieb.Label12.Text = Lab_ControlModeSwitch.Text
+    End Sub
+
+    ''' <summary>
+    ''' Hands the shown record to a live window that has just opened: the handlers below pass values
+    ''' on only when they change.
+    ''' </summary>
+    Friend Sub LiveFensterFuellen()
+        Lab_relativeHeight_TextChanged(Nothing, Nothing)
+        Lab_distanceHP_TextChanged(Nothing, Nothing)
+        Lab_flyState_TextChanged(Nothing, Nothing)
+        Lab_connectedToRC_TextChanged(Nothing, Nothing)
+        Lab_ControlModeSwitch_TextChanged(Nothing, Nothing)
+        Lab_ControlThrottle_TextChanged(Nothing, Nothing)
+        Lab_ControlRudder_TextChanged(Nothing, Nothing)
+        Lab_ControlAileron_TextChanged(Nothing, Nothing)
+        Lab_ControlElevator_TextChanged(Nothing, Nothing)
+        Lab_Volt1_TextChanged(Nothing, Nothing)
+        Lab_Volt2_TextChanged(Nothing, Nothing)
+        Lab_Volt3_TextChanged(Nothing, Nothing)
+        Lab_Volt4_TextChanged(Nothing, Nothing)
+        Lab_Volt5_TextChanged(Nothing, Nothing)
+        Lab_Volt6_TextChanged(Nothing, Nothing)
+        Lab_batteryTemp_TextChanged(Nothing, Nothing)
+        Lab_totalVolt_TextChanged(Nothing, Nothing)
+        Lab_VoltSpread_TextChanged(Nothing, Nothing)
     End Sub
 
     Private Sub Lab_ControlElevator_Click(sender As Object, e As EventArgs) Handles Lab_ControlElevator.Click
@@ -112,7 +147,13 @@ Partial Public Class Haubtansicht
     End Sub
 
     Private Sub Lab_connectedToRC_TextChanged(sender As Object, e As EventArgs) Handles Lab_connectedToRC.TextChanged
-
+        If Lab_connectedToRC.Text = "Connected" Then
+            Controller.connected.Text = "Connected"
+            Controller.connected.BackColor = Color.LimeGreen
+        Else
+            Controller.connected.Text = "No Connected"
+            Controller.connected.BackColor = Color.Red
+        End If
     End Sub
 
     Private Sub ToolStripButton17_Click(sender As Object, e As EventArgs) Handles ToolStripButton17.Click
@@ -134,6 +175,8 @@ Partial Public Class Haubtansicht
     End Sub
 
     Private Sub Lab_ControlElevator_TextChanged(sender As Object, e As EventArgs) Handles Lab_ControlElevator.TextChanged
+        Controller.ZeigeStick(Lab_ControlElevator.Text, Controller.ProgressBar2, Controller.Label443, Controller.ProgressBar9, Controller.Label442)
+        Antrieb.Label124.Text = Lab_ControlElevator.Text
     End Sub
 
     Private Sub Lab_Yaw360_TextChanged(sender As Object, e As EventArgs) Handles Lab_Yaw360.TextChanged
@@ -218,6 +261,7 @@ Partial Public Class Haubtansicht
     End Sub
 
     Private Sub Lab_totalVolt_TextChanged(sender As Object, e As EventArgs) Handles Lab_totalVolt.TextChanged
+        If Created Then Energie.Label166.Text = Lab_totalVolt.Text
         If Val(Lab_totalVolt.Text) > 0 Then
             ' The total-voltage limit is the per-cell minimum plus 3, so a setting of 3.5 turns
             ' this red below 6.5. A value of zero or non-numeric text is skipped, so the last
@@ -237,6 +281,7 @@ Partial Public Class Haubtansicht
     End Sub
 
     Private Sub Lab_VoltSpread_TextChanged(sender As Object, e As EventArgs) Handles Lab_VoltSpread.TextChanged
+        If Created Then Energie.Label230.Text = Lab_VoltSpread.Text
         If Val(Lab_VoltSpread.Text) <> 0 Then
             Dim z As Double = Val(Lab_VoltSpread.Text)
             ' The warning band is tested before the critical band, so orange wins where the two

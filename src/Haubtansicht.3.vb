@@ -495,6 +495,7 @@ Partial Public Class Haubtansicht
         ' the value and a separate label carries the warning colour: Label20/Label21,
         ' Label18/Label19 and Label22/Label25.
         BigMap.Label20.Text = Lab_Volt4.Text
+        If Created Then Energie.Label5.Text = Lab_Volt4.Text
         ' A reading of 0 or an empty or non-numeric label fails this check, so both colours stay
         ' as they were.
         If Val(Lab_Volt4.Text) > 0 Then
@@ -524,6 +525,7 @@ Partial Public Class Haubtansicht
 
     Private Sub Lab_Volt5_TextChanged(sender As Object, e As EventArgs) Handles Lab_Volt5.TextChanged
         BigMap.Label18.Text = Lab_Volt5.Text
+        If Created Then Energie.Label7.Text = Lab_Volt5.Text
         If Val(Lab_Volt5.Text) > 0 Then
             If Val(Lab_Volt5.Text) < Val(var_minZellspannung) Then
                 Lab_Volt5.BackColor = Color.Red
@@ -544,6 +546,7 @@ Partial Public Class Haubtansicht
 
     Private Sub Lab_Volt6_TextChanged(sender As Object, e As EventArgs) Handles Lab_Volt6.TextChanged
         BigMap.Label22.Text = Lab_Volt6.Text
+        If Created Then Energie.Label9.Text = Lab_Volt6.Text
         If Val(Lab_Volt6.Text) > 0 Then
 
             If Val(Lab_Volt6.Text) < Val(var_minZellspannung) Then

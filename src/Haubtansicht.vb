@@ -567,6 +567,7 @@ Partial Public Class Haubtansicht
 
     Private Sub Lab_batteryTemp_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Lab_batteryTemp.TextChanged
         BigMap.Label1.Text = Lab_batteryTemp.Text
+        If Created Then Energie.Label194.Text = Lab_batteryTemp.Text
 
         If Val(Lab_batteryTemp.Text) > 0 Then
 
@@ -638,6 +639,9 @@ Partial Public Class Haubtansicht
 
     Private Sub Lab_Volt1_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Lab_Volt1.TextChanged
         BigMap.Label12.Text = Lab_Volt1.Text
+        ' Energie bekommt Werte erst, wenn dieses Fenster steht: beim Aufbau fragt es nach ihm, und
+        ' die Vorgaben dieser Labels melden sich schon während des eigenen Aufbaus
+        If Created Then Energie.Label200.Text = Lab_Volt1.Text
 
         If Val(Lab_Volt1.Text) > 0 Then
             ' Zero or non-numeric voltage is not coloured. Below var_minZellspannung the alarm

@@ -85,4 +85,80 @@ Public Class LiveFensterTests
                 End Sub)
     End Sub
 
+    ''' <summary>Lädt Flug1, zeigt den Datensatz n und gibt seine Felder.</summary>
+    Private Shared Function Zeige(ByVal n As Integer) As String()
+        var_Existenzpruefung = "FALSE"
+        Gui.LadeLog("Flug1.csv")
+        Forms.Haubtansicht.HScrollBar1.Value = n
+        Return File.ReadAllLines(Gui.Datenpfad("Flug1.csv"))(n).Split(","c)
+    End Function
+
+    <Fact>
+    Public Sub ControllerZeigtSticksVerbindungUndModusDesDatensatzes()
+        Gui.Run(Sub()
+                    Dim h = Forms.Haubtansicht
+                    Zeige(10)
+                    ' neu geöffnet rückt er auf 11 vor; Höhenruder 5000, Connected und P gleichen Datensatz 10
+                    Forms.Controller.Dispose()
+                    h.ToolStripButton10.PerformClick()
+                    Dim c = Forms.Controller
+                    Dim Prozent = Function(v As Double) Format(v, "000.00%")
+                    Assert.Equal({50, 0}, {c.ProgressBar2.Value, c.ProgressBar9.Value})
+                    Assert.Equal({Prozent(0.5), Prozent(0)}, {c.Label443.Text, c.Label442.Text})
+                    Assert.Equal({"60.0", "Connected", "P"}, {c.Label366.Text, c.connected.Text, c.PMode.Text})
+                    Assert.Equal(Color.LimeGreen, c.Label279.BackColor)
+                    h.HScrollBar1.Value = 14
+                    Assert.Equal({0, 40}, {c.ProgressBar2.Value, c.ProgressBar9.Value})
+                    Assert.Equal(Prozent(0.4), c.Label442.Text)
+                    h.HScrollBar1.Value = 17
+                    Assert.Equal({30, 0}, {c.ProgressBar6.Value, c.ProgressBar7.Value})
+                    h.HScrollBar1.Value = 30
+                    Assert.Equal({20, 0}, {c.ProgressBar11.Value, c.ProgressBar12.Value})
+                    h.HScrollBar1.Value = 33
+                    Assert.Equal({0, 30}, {c.ProgressBar13.Value, c.ProgressBar10.Value})
+                    Assert.Equal(Prozent(0.3), c.Label441.Text)
+                    c.Close()
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AntriebZeigtSticksUndModusDesDatensatzes()
+        Gui.Run(Sub()
+                    Zeige(10)
+                    Forms.Antrieb.Dispose()
+                    Forms.Haubtansicht.ToolStripButton20.PerformClick()
+                    Dim a = Forms.Antrieb
+                    Assert.Equal({"5000", "P"}, {a.Label124.Text, a.Label12.Text})
+                    Assert.True(a.PictureBox9.Visible)
+                    Forms.Haubtansicht.HScrollBar1.Value = 33
+                    Assert.Equal({"0", "-3000"}, {a.Label124.Text, a.Label132.Text})
+                    a.Close()
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EnergieZeigtZellenTemperaturSpannungUndSpreizungDesDatensatzes()
+        Gui.Run(Sub()
+                    Dim f = Zeige(25)
+                    Forms.Energie.Dispose()
+                    Forms.Haubtansicht.ToolStripButton19.PerformClick()
+                    Dim en = Forms.Energie
+                    Assert.Equal({f(55), f(56), f(57), f(58), f(59), f(60)}, {en.Label200.Text, en.Label198.Text, en.Label196.Text, en.Label5.Text, en.Label7.Text, en.Label9.Text})
+                    Assert.Equal(3300, en.Volt3.Value)
+                    Assert.Equal({f(62), f(63), f(64)}, {en.Label166.Text, en.Label194.Text, en.Label230.Text})
+                    en.Close()
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub HoeheUndEntfernungZeigtBeimOeffnenDenDatensatz()
+        Gui.Run(Sub()
+                    Dim f = Zeige(20)
+                    Forms.FlugDiagramm.Dispose()
+                    Forms.Haubtansicht.ToolStripButton21.PerformClick()
+                    Assert.Equal({f(10), Format(Int(Val(f(36))), "###0")}, {Forms.FlugDiagramm.Label2.Text, Forms.FlugDiagramm.Label8.Text})
+                    Forms.FlugDiagramm.Close()
+                End Sub)
+    End Sub
+
 End Class
