@@ -115,6 +115,8 @@ Partial Public Class Haubtansicht
     Friend Sub LiveFensterFuellen()
         Lab_relativeHeight_TextChanged(Nothing, Nothing)
         Lab_distanceHP_TextChanged(Nothing, Nothing)
+        Lab_distanceTravelled_TextChanged(Nothing, Nothing)
+        Lab_pressure_TextChanged(Nothing, Nothing)
         Lab_flyState_TextChanged(Nothing, Nothing)
         Lab_connectedToRC_TextChanged(Nothing, Nothing)
         Lab_ControlModeSwitch_TextChanged(Nothing, Nothing)

@@ -156,7 +156,9 @@ Public Class LiveFensterTests
                     Dim f = Zeige(20)
                     Forms.FlugDiagramm.Dispose()
                     Forms.Haubtansicht.ToolStripButton21.PerformClick()
-                    Assert.Equal({f(10), Format(Int(Val(f(36))), "###0")}, {Forms.FlugDiagramm.Label2.Text, Forms.FlugDiagramm.Label8.Text})
+                    With Forms.FlugDiagramm
+                        Assert.Equal({f(10), f(8), Format(Int(Val(f(36))), "###0"), Format(Int(Val(f(39))), "###0")}, {.Label2.Text, .Label6.Text, .Label8.Text, .Label10.Text})
+                    End With
                     Forms.FlugDiagramm.Close()
                 End Sub)
     End Sub
