@@ -118,7 +118,8 @@ Partial Public Class Haubtansicht
 
             HScrollBar1.Minimum = 1                 'muss größer '0' sein
             ' The user reaches at most Maximum - LargeChange + 1 (LargeChange 50 below), so the last
-            ' record is the end of the bar. Code sets Value only up to AnzahlDatensaetze.
+            ' record is the end of the bar. Code sets Value only up to AnzahlDatensaetze; the one
+            ' exception is noted in HScrollBar1_ValueChanged.
             HScrollBar1.Maximum = AnzahlDatensaetze + 49
             HScrollBar1.SmallChange = 1
             HScrollBar1.LargeChange = 50
