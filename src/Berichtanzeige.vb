@@ -126,7 +126,7 @@ Public Class Berichtanzeige
                 szLine = e.Graphics.MeasureString(ListBox1.Items(i).ToString(), f)
 
 
-                If e.MarginBounds.Height >= (intY + szLine.Height) Then
+                If e.MarginBounds.Bottom >= (intY + szLine.Height) Then
                     e.Graphics.DrawString(ListBox1.Items(i).ToString, f, Brushes.Black, x, intY)
                     intY = CInt(intY + szLine.Height)
                 Else
