@@ -145,6 +145,8 @@ Public Class LiveFensterTests
                     Dim en = Forms.Energie
                     Assert.Equal({f(55), f(56), f(57), f(58), f(59), f(60)}, {en.Label200.Text, en.Label198.Text, en.Label196.Text, en.Label5.Text, en.Label7.Text, en.Label9.Text})
                     Assert.Equal(3300, en.Volt3.Value)
+                    en.Label200.Text = "4.5"
+                    Assert.Equal(4400, en.Volt1.Value)
                     Assert.Equal({f(62), f(63), f(64)}, {en.Label166.Text, en.Label194.Text, en.Label230.Text})
                     en.Close()
                 End Sub)
