@@ -9,7 +9,7 @@ Public Class FormAccel
         Me.Update()
         Me.Icon = Haubtansicht.Icon
 
-        AccelY.Dock = DockStyle.Top
+        ACCELx.Dock = DockStyle.Top
         AccelY.Dock = DockStyle.Top
         AccelZ.Dock = DockStyle.Top
 
