@@ -312,7 +312,7 @@ Partial Public Class Haubtansicht
             Schnellanalyse.Show()
             Schnellanalyse.BringToFront()
         Else
-            MsgBox("Es wurde noch keine Logdatei geladen!", vbAbortRetryIgnore + vbInformation + vbYesNo, "Funktionsaufruf fehlgeschlagen")
+            MsgBox("Es wurde noch keine Logdatei geladen!", vbOKOnly + vbInformation, "Funktionsaufruf fehlgeschlagen")
         End If
     End Sub
 
