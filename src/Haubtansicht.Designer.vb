@@ -721,7 +721,7 @@ Partial Class Haubtansicht
         Me.StatistikSpeedToolStripMenuItem.Enabled = False
         Me.StatistikSpeedToolStripMenuItem.Image = My.Resources.Resources.DIAG_Speed
         Me.StatistikSpeedToolStripMenuItem.Name = "StatistikSpeedToolStripMenuItem"
-        Me.StatistikSpeedToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.S), System.Windows.Forms.Keys)
+        Me.StatistikSpeedToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.G), System.Windows.Forms.Keys)
         Me.StatistikSpeedToolStripMenuItem.Size = New System.Drawing.Size(293, 22)
         Me.StatistikSpeedToolStripMenuItem.Text = "Diagramme Speed ( Direktaufruf )"
         '
