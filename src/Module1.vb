@@ -323,7 +323,7 @@ Module Module1
                         Case 0
                             Return "Windows 95"
                         Case 10
-                            If .Version.Revision.ToString() = "2222A" Then
+                            If .Version.Build = 2222 Then
                                 Return "Windows 98 Second Edition"
                             Else
                                 Return "Windows 98"
@@ -453,9 +453,10 @@ Module Module1
     End Function
 
     Public Function ZipFile(ByVal sFile As String, Optional ByVal sZipFile As String = "") As Boolean
+        Dim oIn As FileStream = Nothing, oOut As FileStream = Nothing
         Try
             If File.Exists(sFile) Then
-                Dim oIn As FileStream, oOut As FileStream, bDaten() As Byte, oGZip As GZipStream
+                Dim bDaten() As Byte, oGZip As GZipStream
                 If sZipFile.Length = 0 Then
                     With New FileInfo(sFile)
                         sZipFile = .DirectoryName
@@ -485,9 +486,12 @@ Module Module1
                     .Close()
                 End With
                 oOut.Close()
+                Return True
             End If
-            Return True
+            Return False
         Catch ex As Exception
+            If oIn IsNot Nothing Then oIn.Close()
+            If oOut IsNot Nothing Then oOut.Close()
             Return False
         End Try
     End Function
