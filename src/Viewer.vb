@@ -335,7 +335,7 @@ Partial Public Class Viewer
     End Sub
 
     Private Sub ToolStripButton5_Click(sender As Object, e As EventArgs)
-        db_SFilter = "="
+        db_SFilter = "<"
         ToolStripButton2.Checked = False
         ToolStripButton3.Checked = False
         ToolStripButton4.Checked = False
