@@ -54,7 +54,7 @@ Partial Public Class Haubtansicht
         End If
     End Sub
 
-    Private Sub Lab_avgVolts_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Lab_currentMin.TextChanged
+    Private Sub Lab_currentMin_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Lab_currentMin.TextChanged
 
 
     End Sub
@@ -254,11 +254,11 @@ Partial Public Class Haubtansicht
 
     End Sub
 
-    Private Sub Lab_SmartBattBattPercent_Click(sender As Object, e As EventArgs) Handles Lab_lowVoltage.Click
+    Private Sub Lab_lowVoltage_Click(sender As Object, e As EventArgs) Handles Lab_lowVoltage.Click
 
     End Sub
 
-    Private Sub Lab_SmartBattBattPercent_TextChanged(sender As Object, e As EventArgs) Handles Lab_lowVoltage.TextChanged
+    Private Sub Lab_lowVoltage_TextChanged(sender As Object, e As EventArgs) Handles Lab_lowVoltage.TextChanged
 
     End Sub
 
@@ -448,7 +448,7 @@ Partial Public Class Haubtansicht
         DBFormular.BringToFront()
     End Sub
 
-    Private Sub Lab_velD_Click(sender As Object, e As EventArgs) Handles Lab_FlugUhrzeit.Click
+    Private Sub Lab_FlugUhrzeit_Click(sender As Object, e As EventArgs) Handles Lab_FlugUhrzeit.Click
 
     End Sub
 

@@ -49,10 +49,10 @@ Public Class StatistikWatt
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub Energie_DoubleClick(sender As Object, e As EventArgs) Handles WATT.DoubleClick
+    Private Sub WATT_DoubleClick(sender As Object, e As EventArgs) Handles WATT.DoubleClick
     End Sub
 
-    Private Sub Energie_Click(sender As Object, e As EventArgs) Handles WATT.Click
+    Private Sub WATT_Click(sender As Object, e As EventArgs) Handles WATT.Click
     End Sub
 
     Private Sub StatistikEnergie_Resize(sender As Object, e As EventArgs) Handles Me.Resize
