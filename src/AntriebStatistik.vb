@@ -15,25 +15,24 @@ Public Class AntriebStatistik
     Private Sub StatistikAntriebAufbau()
         Me.Cursor = Cursors.WaitCursor
         Try
-            Dim gps() As Integer
-            Dim glo() As Integer
-            Dim gps2() As Integer
-            Dim glo2() As Integer
+            Dim DrehzahlVL() As Integer
+            Dim DrehzahlVR() As Integer
+            Dim DrehzahlHL() As Integer
+            Dim DrehzahlHR() As Integer
 
-            Dim gps_time() As String
-            Dim glo_time() As String
-            Dim time2() As String
-            Dim time3() As String
+            Dim ZeitVL() As String
+            Dim ZeitVR() As String
+            Dim ZeitHL() As String
+            Dim ZeitHR() As String
 
-            ReDim gps(AnzahlDatensaetze)
-            ReDim glo(AnzahlDatensaetze)
-            ReDim gps2(AnzahlDatensaetze)
-            ReDim gps2(AnzahlDatensaetze)
-            ReDim glo2(AnzahlDatensaetze)
-            ReDim gps_time(AnzahlDatensaetze)
-            ReDim glo_time(AnzahlDatensaetze)
-            ReDim time2(AnzahlDatensaetze)
-            ReDim time3(AnzahlDatensaetze)
+            ReDim DrehzahlVL(AnzahlDatensaetze)
+            ReDim DrehzahlVR(AnzahlDatensaetze)
+            ReDim DrehzahlHL(AnzahlDatensaetze)
+            ReDim DrehzahlHR(AnzahlDatensaetze)
+            ReDim ZeitVL(AnzahlDatensaetze)
+            ReDim ZeitVR(AnzahlDatensaetze)
+            ReDim ZeitHL(AnzahlDatensaetze)
+            ReDim ZeitHR(AnzahlDatensaetze)
 
             Temp1.Series.Item(0).Points.Invalidate()
             Temp1.Series.Item(0).Points.Clear()
@@ -53,19 +52,19 @@ Public Class AntriebStatistik
                     SatzArray = Split(akt_Satz, ",")
                     ' Field 2 holds milliseconds. The X values are strings, so points are placed
                     ' by their order, not by time.
-                    gps_time(Zeile) = SecToTime(Val(SatzArray(2)) / 1000)
-                    glo_time(Zeile) = SecToTime(Val(SatzArray(2)) / 1000)
-                    time2(Zeile) = SecToTime(Val(SatzArray(2)) / 1000)
-                    time3(Zeile) = SecToTime(Val(SatzArray(2)) / 1000)
+                    ZeitVL(Zeile) = SecToTime(Val(SatzArray(2)) / 1000)
+                    ZeitVR(Zeile) = SecToTime(Val(SatzArray(2)) / 1000)
+                    ZeitHL(Zeile) = SecToTime(Val(SatzArray(2)) / 1000)
+                    ZeitHR(Zeile) = SecToTime(Val(SatzArray(2)) / 1000)
                     ' Fields 92 to 95 feed the charts titled VL, VR, HL and HR in that order.
-                    gps(Zeile) = Val(SatzArray(92))
-                    Temp1.Series.Item(0).Points.AddXY(gps_time(Zeile), gps(Zeile))
-                    glo(Zeile) = Val(SatzArray(93))
-                    temp2.Series.Item(0).Points.AddXY(glo_time(Zeile), glo(Zeile))
-                    gps2(Zeile) = Val(SatzArray(94))
-                    temp3.Series.Item(0).Points.AddXY(time2(Zeile), gps2(Zeile))
-                    glo2(Zeile) = Val(SatzArray(95))
-                    temp4.Series.Item(0).Points.AddXY(time3(Zeile), glo2(Zeile))
+                    DrehzahlVL(Zeile) = Val(SatzArray(92))
+                    Temp1.Series.Item(0).Points.AddXY(ZeitVL(Zeile), DrehzahlVL(Zeile))
+                    DrehzahlVR(Zeile) = Val(SatzArray(93))
+                    temp2.Series.Item(0).Points.AddXY(ZeitVR(Zeile), DrehzahlVR(Zeile))
+                    DrehzahlHL(Zeile) = Val(SatzArray(94))
+                    temp3.Series.Item(0).Points.AddXY(ZeitHL(Zeile), DrehzahlHL(Zeile))
+                    DrehzahlHR(Zeile) = Val(SatzArray(95))
+                    temp4.Series.Item(0).Points.AddXY(ZeitHR(Zeile), DrehzahlHR(Zeile))
                 End If
             Next Zeile
             Temp1.Update()

@@ -14,7 +14,7 @@ Public Class FormAccel
         AccelZ.Dock = DockStyle.Top
 
         '--- Statistik ohne Auswahllisten-Event  ----
-        StatistikSpeedAufbau()
+        StatistikAccelAufbau()
 
     End Sub
 
@@ -24,20 +24,20 @@ Public Class FormAccel
     ''' <summary>
     ''' Plots fields 12, 13 and 14 of each non-empty line in LogZeilen as X, Y and Z.
     ''' </summary>
-    Private Sub StatistikSpeedAufbau()
+    Private Sub StatistikAccelAufbau()
 
         Cursor = Cursors.WaitCursor
 
         Try
-            Dim V_Motordrehzahl() As Single = Nothing
-            Dim V_Punktek() As Single = Nothing
-            Dim V_Punkte() As Single = Nothing
+            Dim V_AccelX() As Single = Nothing
+            Dim V_AccelY() As Single = Nothing
+            Dim V_AccelZ() As Single = Nothing
             Dim V_PunkteX() As String = Nothing
 
             ' Index 0 stays unused because the loop starts at 1.
-            ReDim V_Motordrehzahl(AnzahlDatensaetze)
-            ReDim V_Punktek(AnzahlDatensaetze)
-            ReDim V_Punkte(AnzahlDatensaetze)
+            ReDim V_AccelX(AnzahlDatensaetze)
+            ReDim V_AccelY(AnzahlDatensaetze)
+            ReDim V_AccelZ(AnzahlDatensaetze)
             ReDim V_PunkteX(AnzahlDatensaetze)
 
 
@@ -62,14 +62,14 @@ Public Class FormAccel
 
                     ' A line with fewer than 15 fields throws here; the catch shows the message
                     ' and keeps the points already added.
-                    V_Motordrehzahl(g) = Val(SatzArray(12))
-                    ACCELx.Series(0).Points.AddXY(V_PunkteX(g), V_Motordrehzahl(g))
+                    V_AccelX(g) = Val(SatzArray(12))
+                    ACCELx.Series(0).Points.AddXY(V_PunkteX(g), V_AccelX(g))
 
-                    V_Punktek(g) = Val(SatzArray(13))
-                    AccelY.Series(0).Points.AddXY(V_PunkteX(g), V_Punktek(g))
+                    V_AccelY(g) = Val(SatzArray(13))
+                    AccelY.Series(0).Points.AddXY(V_PunkteX(g), V_AccelY(g))
 
-                    V_Punkte(g) = Val(SatzArray(14))
-                    AccelZ.Series(0).Points.AddXY(V_PunkteX(g), V_Punkte(g))
+                    V_AccelZ(g) = Val(SatzArray(14))
+                    AccelZ.Series(0).Points.AddXY(V_PunkteX(g), V_AccelZ(g))
 
 
                 End If

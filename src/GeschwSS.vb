@@ -24,12 +24,12 @@ Public Class GeschwSS
         Me.Cursor = Cursors.WaitCursor
         Try
 
-            Dim gps_ergS1() As Single = Nothing
-            Dim gps_ergS2() As Single = Nothing
+            Dim SteigSinkWerte() As Single = Nothing
+            Dim MaxSinkWerte() As Single = Nothing
             Dim X_datum() As String = Nothing
 
-            ReDim gps_ergS1(AnzahlDatensaetze)
-            ReDim gps_ergS2(AnzahlDatensaetze)
+            ReDim SteigSinkWerte(AnzahlDatensaetze)
+            ReDim MaxSinkWerte(AnzahlDatensaetze)
             ReDim X_datum(AnzahlDatensaetze)
 
             SpeedArea1.Series(0).Points.Invalidate()
@@ -51,14 +51,14 @@ Public Class GeschwSS
 
                     '--------------------------------------------------------------------------
                     'Diagramm Spalte 26 Speed Sinken/Steigen m/s ( positive Zahl steigen )
-                    gps_ergS1(i) = Val(SatzArray(26))
+                    SteigSinkWerte(i) = Val(SatzArray(26))
                     ' A row with fewer than 27 fields throws here; the catch ends the loop and
                     ' keeps the points already added.
-                    SpeedArea1.Series(0).Points.AddXY(X_datum(i), gps_ergS1(i))
+                    SpeedArea1.Series(0).Points.AddXY(X_datum(i), SteigSinkWerte(i))
                     '--------------------------------------------------------------------------
                     'Diagramm max. Sinkgeschwindigkeit Linie (Rot)
-                    gps_ergS2(i) = Val(var_maxSinkgeschwindigkeit)
-                    SpeedArea1.Series(1).Points.AddXY(X_datum(i), gps_ergS2(i))
+                    MaxSinkWerte(i) = Val(var_maxSinkgeschwindigkeit)
+                    SpeedArea1.Series(1).Points.AddXY(X_datum(i), MaxSinkWerte(i))
                     '--------------------------------------------------------------------------
 
                 End If

@@ -13,25 +13,25 @@ Public Class MagMod
 
         MagModArea.Dock = DockStyle.Fill
 
-        StatistikmvlAufbau()
+        StatistikMagModAufbau()
     End Sub
     ''' <summary>
     ''' Rebuilds the reading series and both tolerance lines; indexes 0 to 2 follow the order added
     ''' in the designer.
     ''' </summary>
-    Private Sub StatistikmvlAufbau()
+    Private Sub StatistikMagModAufbau()
 
         Me.Cursor = Cursors.WaitCursor
         Try
 
-            Dim gps_ergM1() As Single = Nothing
-            Dim gps_ergM2() As Single = Nothing
-            Dim gps_ergM3() As Single = Nothing
+            Dim MagModWerte() As Single = Nothing
+            Dim UntereToleranz() As Single = Nothing
+            Dim ObereToleranz() As Single = Nothing
             Dim X_datum() As String = Nothing
 
-            ReDim gps_ergM1(AnzahlDatensaetze)
-            ReDim gps_ergM2(AnzahlDatensaetze)
-            ReDim gps_ergM3(AnzahlDatensaetze)
+            ReDim MagModWerte(AnzahlDatensaetze)
+            ReDim UntereToleranz(AnzahlDatensaetze)
+            ReDim ObereToleranz(AnzahlDatensaetze)
             ReDim X_datum(AnzahlDatensaetze)
 
             MagModArea.Series(0).Points.Invalidate()
@@ -56,18 +56,18 @@ Public Class MagMod
 
                     '--------------------------------------------------------------------------
                     'Diagramm MagMod (Spalte 23)
-                    gps_ergM1(i) = Val(SatzArray(23))
+                    MagModWerte(i) = Val(SatzArray(23))
                     ' Val gives 0 for non-numeric text, so an unreadable field plots as 0; a row
                     ' with fewer than 24 fields throws and the catch ends the loop.
-                    MagModArea.Series(0).Points.AddXY(X_datum(i), gps_ergM1(i))
+                    MagModArea.Series(0).Points.AddXY(X_datum(i), MagModWerte(i))
 
                     ' The tolerance values repeat on every row so each line spans the same x range
                     ' as the readings.
-                    gps_ergM2(i) = Val(var_MagnetfeldFehlerW1)
-                    MagModArea.Series(1).Points.AddXY(X_datum(i), gps_ergM2(i)) 'untere Toleranz
+                    UntereToleranz(i) = Val(var_MagnetfeldFehlerW1)
+                    MagModArea.Series(1).Points.AddXY(X_datum(i), UntereToleranz(i)) 'untere Toleranz
 
-                    gps_ergM3(i) = Val(var_MagnetfeldFehlerW2)
-                    MagModArea.Series(2).Points.AddXY(X_datum(i), gps_ergM3(i)) 'Obere Toleranz
+                    ObereToleranz(i) = Val(var_MagnetfeldFehlerW2)
+                    MagModArea.Series(2).Points.AddXY(X_datum(i), ObereToleranz(i)) 'Obere Toleranz
                     '--------------------------------------------------------------------------
 
                 End If
