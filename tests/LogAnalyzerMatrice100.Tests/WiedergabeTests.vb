@@ -1,4 +1,4 @@
-''' <summary>Issue 4: Datensatzanzeige über die Scrollbar und Fluganimation (Play/Pause/Stop, Range, Tempo).</summary>
+''' <summary>Datensatzanzeige über die Scrollbar und Fluganimation (Play/Pause/Stop, Range, Tempo).</summary>
 Public Class WiedergabeTests
 
     ' Spalte → Label laut Kopf von LadeFlugdaten ("-" = nicht angezeigt)
