@@ -1,4 +1,0 @@
-Partial Class GP
-    Inherits System.Windows.Forms.Form
-
-End Class
