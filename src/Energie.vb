@@ -11,7 +11,7 @@ Public Class Energie
         ' The bars run from 3000 to 4400: readings under 3000 are skipped, readings above 4400
         ' fill the bar. Example: 3.85 V gives 3850. Empty text reads as 0 and leaves the bar
         ' unchanged.
-        If wert >= 3000 Then Volt1.Value = Math.Min(wert, Volt1.Maximum)
+        If wert >= Volt1.Minimum Then Volt1.Value = Math.Min(wert, Volt1.Maximum)
     End Sub
 
     Private Sub Label198_Click(sender As Object, e As EventArgs) Handles Label198.Click
@@ -20,7 +20,7 @@ Public Class Energie
 
     Private Sub Label198_TextChanged(sender As Object, e As EventArgs) Handles Label198.TextChanged
         Dim wert As Double = Val(Label198.Text) * 1000
-        If wert >= 3000 Then Volt2.Value = Math.Min(wert, Volt2.Maximum)
+        If wert >= Volt2.Minimum Then Volt2.Value = Math.Min(wert, Volt2.Maximum)
     End Sub
 
     Private Sub Label196_Click(sender As Object, e As EventArgs) Handles Label196.Click
@@ -28,7 +28,7 @@ Public Class Energie
     End Sub
     Private Sub Label196_TextChanged(sender As Object, e As EventArgs) Handles Label196.TextChanged
         Dim wert As Double = Val(Label196.Text) * 1000
-        If wert >= 3000 Then Volt3.Value = Math.Min(wert, Volt3.Maximum)
+        If wert >= Volt3.Minimum Then Volt3.Value = Math.Min(wert, Volt3.Maximum)
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
@@ -56,7 +56,7 @@ Public Class Energie
 
     Private Sub Label5_TextChanged(sender As Object, e As EventArgs) Handles Label5.TextChanged
         Dim wert As Double = Val(Label5.Text) * 1000
-        If wert >= 3000 Then Volt4.Value = Math.Min(wert, Volt4.Maximum)
+        If wert >= Volt4.Minimum Then Volt4.Value = Math.Min(wert, Volt4.Maximum)
     End Sub
 
     Private Sub Label7_Click(sender As Object, e As EventArgs) Handles Label7.Click
@@ -65,7 +65,7 @@ Public Class Energie
 
     Private Sub Label7_TextChanged(sender As Object, e As EventArgs) Handles Label7.TextChanged
         Dim wert As Double = Val(Label7.Text) * 1000
-        If wert >= 3000 Then Volt5.Value = Math.Min(wert, Volt5.Maximum)
+        If wert >= Volt5.Minimum Then Volt5.Value = Math.Min(wert, Volt5.Maximum)
 
     End Sub
 
@@ -75,7 +75,7 @@ Public Class Energie
 
     Private Sub Label9_TextChanged(sender As Object, e As EventArgs) Handles Label9.TextChanged
         Dim wert As Double = Val(Label9.Text) * 1000
-        If wert >= 3000 Then Volt6.Value = Math.Min(wert, Volt6.Maximum)
+        If wert >= Volt6.Minimum Then Volt6.Value = Math.Min(wert, Volt6.Maximum)
 
     End Sub
 
