@@ -73,7 +73,6 @@ Partial Public Class Haubtansicht
         angle = Val(Lab_Yaw.Text)
         If Not Draufsicht.IsDisposed Then
             If Draufsicht.Visible Then
-                Dim druckWert As Integer = Int(Val(Lab_pressure.Text))
                 With Draufsicht
                 End With
             End If
