@@ -158,15 +158,12 @@ Partial Public Class Haubtansicht
     End Sub
 
     Private Sub ToolStripButton17_Click(sender As Object, e As EventArgs) Handles ToolStripButton17.Click
-        Dim ua As Boolean
     End Sub
 
     Private Sub ToolStripButton7_Click(sender As Object, e As EventArgs) Handles ToolStripButton7.Click
-        Dim ua As Boolean
     End Sub
 
     Private Sub ToolStripButton6_Click(sender As Object, e As EventArgs) Handles ToolStripButton6.Click
-        Dim ua As Boolean
     End Sub
 
     Private Sub Lab_Yaw_Click(sender As Object, e As EventArgs) Handles Lab_Yaw.Click
