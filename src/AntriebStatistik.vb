@@ -20,19 +20,13 @@ Public Class AntriebStatistik
             Dim DrehzahlHL() As Integer
             Dim DrehzahlHR() As Integer
 
-            Dim ZeitVL() As String
-            Dim ZeitVR() As String
-            Dim ZeitHL() As String
-            Dim ZeitHR() As String
+            Dim Zeit() As String
 
             ReDim DrehzahlVL(AnzahlDatensaetze)
             ReDim DrehzahlVR(AnzahlDatensaetze)
             ReDim DrehzahlHL(AnzahlDatensaetze)
             ReDim DrehzahlHR(AnzahlDatensaetze)
-            ReDim ZeitVL(AnzahlDatensaetze)
-            ReDim ZeitVR(AnzahlDatensaetze)
-            ReDim ZeitHL(AnzahlDatensaetze)
-            ReDim ZeitHR(AnzahlDatensaetze)
+            ReDim Zeit(AnzahlDatensaetze)
 
             Temp1.Series.Item(0).Points.Invalidate()
             Temp1.Series.Item(0).Points.Clear()
@@ -52,19 +46,16 @@ Public Class AntriebStatistik
                     SatzArray = Split(akt_Satz, ",")
                     ' Field 2 holds milliseconds. The X values are strings, so points are placed
                     ' by their order, not by time.
-                    ZeitVL(Zeile) = SecToTime(Val(SatzArray(2)) / 1000)
-                    ZeitVR(Zeile) = SecToTime(Val(SatzArray(2)) / 1000)
-                    ZeitHL(Zeile) = SecToTime(Val(SatzArray(2)) / 1000)
-                    ZeitHR(Zeile) = SecToTime(Val(SatzArray(2)) / 1000)
+                    Zeit(Zeile) = SecToTime(Val(SatzArray(2)) / 1000)
                     ' Fields 92 to 95 feed the charts titled VL, VR, HL and HR in that order.
                     DrehzahlVL(Zeile) = Val(SatzArray(92))
-                    Temp1.Series.Item(0).Points.AddXY(ZeitVL(Zeile), DrehzahlVL(Zeile))
+                    Temp1.Series.Item(0).Points.AddXY(Zeit(Zeile), DrehzahlVL(Zeile))
                     DrehzahlVR(Zeile) = Val(SatzArray(93))
-                    temp2.Series.Item(0).Points.AddXY(ZeitVR(Zeile), DrehzahlVR(Zeile))
+                    temp2.Series.Item(0).Points.AddXY(Zeit(Zeile), DrehzahlVR(Zeile))
                     DrehzahlHL(Zeile) = Val(SatzArray(94))
-                    temp3.Series.Item(0).Points.AddXY(ZeitHL(Zeile), DrehzahlHL(Zeile))
+                    temp3.Series.Item(0).Points.AddXY(Zeit(Zeile), DrehzahlHL(Zeile))
                     DrehzahlHR(Zeile) = Val(SatzArray(95))
-                    temp4.Series.Item(0).Points.AddXY(ZeitHR(Zeile), DrehzahlHR(Zeile))
+                    temp4.Series.Item(0).Points.AddXY(Zeit(Zeile), DrehzahlHR(Zeile))
                 End If
             Next Zeile
             Temp1.Update()
