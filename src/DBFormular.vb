@@ -141,7 +141,7 @@ Public Class DBFormular
     Public Function BinaryZuText(txt As String)
         Dim myString As String = Nothing
 
-        Dim input As String = Regex.Replace(TextBox1.Text, "[^01]", "")
+        Dim input As String = Regex.Replace(txt, "[^01]", "")
         Dim lbHex(CInt(input.Length / 8 - 1)) As Byte
         For i As Integer = 0 To lbHex.Length - 1
             ' Each group of 8 digits is one byte, so "01000001" gives 65, which is "A".
