@@ -504,11 +504,8 @@ Module Module1
         Debug.Print("Erstellungsdatum: " & oFile.CreationTime)
         Debug.Print("Letzter Zugriff: " & oFile.LastAccessTime)
         Debug.Print("Letzte Änderung: " & oFile.LastWriteTime)
-        oFile.CreationTime = New DateTime(2009, 5, 15, 13, 12, 11)
-        oFile.LastAccessTime = New DateTime(2009, 5, 16, 13, 12, 11)
-        oFile.LastWriteTime = New DateTime(2009, 5, 17, 13, 12, 11)
         oFile = Nothing
-        Return (Datei)
+        Return (Zeit)
     End Function
 
 
