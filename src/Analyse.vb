@@ -571,12 +571,13 @@ Module Analyse
                         End If
 
                         'Flugstrecken je Modus ermitteln
-                        If controlMode = "P" Then
+                        If controlMode = "P" And n < AnzahlDatensaetze - 9 Then
                             ' Flight distance per mode. On entering a mode, the current
                             ' Flugstrecke plus 0.1 is stored. A stored value of 0 means no open
                             ' segment, and the 0.1 keeps the value above 0 even when the mode
                             ' starts at distance 0. On leaving, the difference is added: entered
-                            ' at 120 m and left at 450 m adds 450 - 120.1 = 329.9 m.
+                            ' at 120 m and left at 450 m adds 450 - 120.1 = 329.9 m. The last row
+                            ' of the window closes a segment that is still open.
                             If Pmode_state = 0 Then Pmode_Tempstart = Flugstrecke + 0.1
                             Pmode_state = 1
                         Else
@@ -601,7 +602,7 @@ Module Analyse
                         ' InStr returns the position of the text or 0, and any non-zero position
                         ' counts as True. A mode is recognised either by FlugModusNr or by text in
                         ' FlightAction, and the same open/close scheme as for the P mode applies.
-                        If FlugModusNr = 2 Or InStr(UCase(FlightAction), "WAYPOINT") Or (n = AnzahlDatensaetze - 1 And WayPoint_state = 1) Then
+                        If (FlugModusNr = 2 Or InStr(UCase(FlightAction), "WAYPOINT")) And n < AnzahlDatensaetze - 9 Then
                             If WayPoint_state = 0 Then WayPoint_Tempstart = Flugstrecke + 0.1
                             WayPoint_state = 1
                         Else
@@ -612,7 +613,7 @@ Module Analyse
                             WayPoint_state = 0
                         End If
 
-                        If FlugModusNr = 20 Or InStr(UCase(FlightAction), "FOLLOWME") Or (n = AnzahlDatensaetze - 1 And FollowMe_state = 1) Then
+                        If (FlugModusNr = 20 Or InStr(UCase(FlightAction), "FOLLOWME")) And n < AnzahlDatensaetze - 9 Then
                             If FollowMe_state = 0 Then FollowMe_Tempstart = Flugstrecke + 0.1
                             FollowMe_state = 1
                         Else
@@ -623,7 +624,7 @@ Module Analyse
                             FollowMe_state = 0
                         End If
 
-                        If FlugModusNr = 9 Or InStr(UCase(FlightAction), "HOTPOINT") Or (n = AnzahlDatensaetze - 1 And HotPoint_state = 1) Then
+                        If (FlugModusNr = 9 Or InStr(UCase(FlightAction), "HOTPOINT")) And n < AnzahlDatensaetze - 9 Then
                             If HotPoint_state = 0 Then HotPoint_Tempstart = Flugstrecke + 0.1
                             HotPoint_state = 1
                         Else
@@ -634,7 +635,7 @@ Module Analyse
                             HotPoint_state = 0
                         End If
 
-                        If FlugModusNr = 15 Or InStr(UCase(FlightAction), "GOHOME") Or (n = AnzahlDatensaetze - 1 And GOHome_state = 1) Then
+                        If (FlugModusNr = 15 Or InStr(UCase(FlightAction), "GOHOME")) And n < AnzahlDatensaetze - 9 Then
                             If GOHome_state = 0 Then GOHome_Tempstart = Flugstrecke + 0.1
                             GOHome_state = 1
                         Else
@@ -645,7 +646,7 @@ Module Analyse
                             GOHome_state = 0
                         End If
 
-                        If FlugModusNr = 1 Or InStr(UCase(FlightAction), "ATTI") And InStr(UCase(FlightAction), "GPS-ATTI") = 0 Or (n = AnzahlDatensaetze - 1 And Atti_state = 1) Then
+                        If (FlugModusNr = 1 Or InStr(UCase(FlightAction), "ATTI") And InStr(UCase(FlightAction), "GPS-ATTI") = 0) And n < AnzahlDatensaetze - 9 Then
                             If Atti_state = 0 Then Atti_Tempstart = Flugstrecke + 0.1
                             Atti_state = 1
                         Else
@@ -656,7 +657,7 @@ Module Analyse
                             Atti_state = 0
                         End If
 
-                        If FlugModusNr = 6 Or InStr(UCase(FlightAction), "GPS-ATTI") Or (n = AnzahlDatensaetze - 1 And GPS_ATTI_state = 1) Then
+                        If (FlugModusNr = 6 Or InStr(UCase(FlightAction), "GPS-ATTI")) And n < AnzahlDatensaetze - 9 Then
                             If GPS_ATTI_state = 0 Then GPS_ATTIStart = Flugstrecke + 0.1
                             GPS_ATTI_state = 1
                         Else
@@ -667,7 +668,7 @@ Module Analyse
                             GPS_ATTI_state = 0
                         End If
 
-                        If FlugModusNr = 6 Or InStr(UCase(FlightAction), "SPORT") Or (n = AnzahlDatensaetze - 1 And Sport_state = 1) Then
+                        If (FlugModusNr = 31 Or InStr(UCase(FlightAction), "SPORT")) And n < AnzahlDatensaetze - 9 Then
                             If Sport_state = 0 Then Sport_Tempstart = Flugstrecke + 0.1
                             Sport_state = 1
                         Else
@@ -689,34 +690,35 @@ Module Analyse
                                 StartMinSat = Stoppuhr
                                 MinSatWert = satellites
                             End If
-                            If StartMinSat <> "" Then EndeMinSats = Stoppuhr
-                            If StartMinSat <> "" And (EndeMinSats <> "" Or n = AnzahlDatensaetze) Then
+                        ElseIf StartMinSat <> "" Then
+                            EndeMinSats = Stoppuhr
+                        End If
+                        If StartMinSat <> "" And (EndeMinSats <> "" Or n = AnzahlDatensaetze - 9) Then
 
-                                .FlugberichtGo.Text &= StrDup(92, "-") & vbCrLf
-                                .FlugberichtGo.Text &= Space(38) & UCase("Wenig Satelliten") & vbCrLf
-                                .FlugberichtGo.Text &= Space(35) & StartMinSat & " - " & EndeMinSats & "   (mm:ss)" & vbCrLf
-                                .FlugberichtGo.Text &= StrDup(92, "-") & vbCrLf
-                                .FlugberichtGo.Text &= "niedrigste Anzahl Satelliten: " & Format(MinSatWert, "00") & vbCrLf
-                                .FlugberichtGo.Text &= "akt. Flugzeit (min:sek)     : " & Stoppuhr & vbCrLf
-                                If Haubtansicht.Chk_vertraulich.Checked = False Then
-                                    .FlugberichtGo.Text &= "akt. Longitude              : " & longitude & vbCrLf
-                                    .FlugberichtGo.Text &= "akt. Latitude               : " & latitude & vbCrLf
-                                Else
-                                    .FlugberichtGo.Text &= "akt. Longitude              : " & "#.##########" & vbCrLf
-                                    .FlugberichtGo.Text &= "akt. Latitude               : " & "##.#########" & vbCrLf
-                                End If
-                                .FlugberichtGo.Text &= "akt. Height (m)             : " & Format(RelativeAlt, "###0.00") & vbCrLf
-                                .FlugberichtGo.Text &= "akt. Distance (m)           : " & Format(Distanz, "###0.00") & vbCrLf
-                                .FlugberichtGo.Text &= "akt. Speed (km/h)           : " & Format(Speed, "##0.00") & vbCrLf
-                                .FlugberichtGo.Text &= "akt. Flugmodus              : " & FlightAction & vbCrLf
-                                .FlugberichtGo.Text &= "is hovering                 : " & hoverStatus & vbCrLf
-                                .FlugberichtGo.Text &= " " & vbCrLf
-                                .FlugberichtGo.Text &= " " & vbCrLf
-
-                                StartMinSat = ""
-                                EndeMinSats = ""
-                                MinSatWert = 0
+                            .FlugberichtGo.Text &= StrDup(92, "-") & vbCrLf
+                            .FlugberichtGo.Text &= Space(38) & UCase("Wenig Satelliten") & vbCrLf
+                            .FlugberichtGo.Text &= Space(35) & StartMinSat & " - " & EndeMinSats & "   (mm:ss)" & vbCrLf
+                            .FlugberichtGo.Text &= StrDup(92, "-") & vbCrLf
+                            .FlugberichtGo.Text &= "niedrigste Anzahl Satelliten: " & Format(MinSatWert, "00") & vbCrLf
+                            .FlugberichtGo.Text &= "akt. Flugzeit (min:sek)     : " & Stoppuhr & vbCrLf
+                            If Haubtansicht.Chk_vertraulich.Checked = False Then
+                                .FlugberichtGo.Text &= "akt. Longitude              : " & longitude & vbCrLf
+                                .FlugberichtGo.Text &= "akt. Latitude               : " & latitude & vbCrLf
+                            Else
+                                .FlugberichtGo.Text &= "akt. Longitude              : " & "#.##########" & vbCrLf
+                                .FlugberichtGo.Text &= "akt. Latitude               : " & "##.#########" & vbCrLf
                             End If
+                            .FlugberichtGo.Text &= "akt. Height (m)             : " & Format(RelativeAlt, "###0.00") & vbCrLf
+                            .FlugberichtGo.Text &= "akt. Distance (m)           : " & Format(Distanz, "###0.00") & vbCrLf
+                            .FlugberichtGo.Text &= "akt. Speed (km/h)           : " & Format(Speed, "##0.00") & vbCrLf
+                            .FlugberichtGo.Text &= "akt. Flugmodus              : " & FlightAction & vbCrLf
+                            .FlugberichtGo.Text &= "is hovering                 : " & hoverStatus & vbCrLf
+                            .FlugberichtGo.Text &= " " & vbCrLf
+                            .FlugberichtGo.Text &= " " & vbCrLf
+
+                            StartMinSat = ""
+                            EndeMinSats = ""
+                            MinSatWert = 0
                         End If
 
 
@@ -737,7 +739,7 @@ Module Analyse
                                     AkkuTempWert = Val(AkkuTemperatur)
                                 End If
 
-                                If n = AnzahlDatensaetze And AkkuTemperaturKritisch <> "" Then
+                                If n = AnzahlDatensaetze - 9 And AkkuTemperaturKritisch <> "" Then
                                     AkkuTemperaturWarnung = Stoppuhr
 
                                     .FlugberichtGo.Text &= StrDup(92, "-") & vbCrLf
@@ -774,7 +776,7 @@ Module Analyse
                                     AkkuTempWert = Val(AkkuTemperatur)
                                 End If
 
-                                If n = AnzahlDatensaetze And AkkuTemperaturKritisch <> "" Then
+                                If n = AnzahlDatensaetze - 9 And AkkuTemperaturKritisch <> "" Then
                                     AkkuTemperaturWarnung = Stoppuhr
 
                                     .FlugberichtGo.Text &= StrDup(92, "-") & vbCrLf
@@ -825,7 +827,7 @@ Module Analyse
                         ' and speed are taken from that row, while the temperature shown is the
                         ' highest seen. The reset afterwards lets a new episode open later in the
                         ' flight.
-                        If IMUproblemStart <> "" And (IMUproblemEnde <> "" Or n = AnzahlDatensaetze) Then
+                        If IMUproblemStart <> "" And (IMUproblemEnde <> "" Or n = AnzahlDatensaetze - 9) Then
 
                             .FlugberichtGo.Text &= StrDup(92, "-") & vbCrLf
                             .FlugberichtGo.Text &= Space(31) & "IMU-Temperatur > Limit (" & var_maxIMUTemperaturW2 & " °C )" & vbCrLf
@@ -869,7 +871,7 @@ Module Analyse
                             HeightEnde = Stoppuhr
                         End If
 
-                        If HeightStart <> "" And (HeightEnde <> "" Or n = AnzahlDatensaetze) Then
+                        If HeightStart <> "" And (HeightEnde <> "" Or n = AnzahlDatensaetze - 9) Then
 
                             .FlugberichtGo.Text &= StrDup(92, "-") & vbCrLf
                             .FlugberichtGo.Text &= Space(35) & "Flughöhe > Limit (" & var_MaxHoehe & " m )" & vbCrLf
@@ -909,7 +911,7 @@ Module Analyse
                             DistanzEnde = Stoppuhr
                         End If
 
-                        If DistanzStart <> "" And (DistanzEnde <> "" Or n = AnzahlDatensaetze) Then
+                        If DistanzStart <> "" And (DistanzEnde <> "" Or n = AnzahlDatensaetze - 9) Then
 
                             .FlugberichtGo.Text &= StrDup(92, "-") & vbCrLf
                             .FlugberichtGo.Text &= Space(26) & "Entfernung zum HomePoint > Limit (" & var_maxDistanceHP & " m )" & vbCrLf
@@ -945,13 +947,13 @@ Module Analyse
                             ' BatteriellowVoltageAlarm, not the lowest one.
                             If BatteriellowVoltageStart = "" Then
                                 BatteriellowVoltageStart = Stoppuhr
-                                BatteriellowVoltageAlarm = CInt(BatteryVolts)
+                                BatteriellowVoltageAlarm = Val(BatteryVolts) * 1000
                             End If
                         ElseIf BatteriellowVoltageStart <> "" Then
                             BatteriellowVoltageEnde = Stoppuhr
                         End If
 
-                        If (BatteriellowVoltageStart <> "" And (BatteriellowVoltageEnde <> "" Or n = AnzahlDatensaetze)) Then
+                        If (BatteriellowVoltageStart <> "" And (BatteriellowVoltageEnde <> "" Or n = AnzahlDatensaetze - 9)) Then
 
                             .FlugberichtGo.Text &= StrDup(92, "-") & vbCrLf
                             .FlugberichtGo.Text &= Space(35) & UCase("Gesamtspannung kritisch") & vbCrLf
@@ -996,7 +998,7 @@ Module Analyse
                             RCdisconnectEnde = Stoppuhr
                         End If
 
-                        If RCdisconnectStart <> "" And (RCdisconnectEnde <> "" Or n = AnzahlDatensaetze) Then
+                        If RCdisconnectStart <> "" And (RCdisconnectEnde <> "" Or n = AnzahlDatensaetze - 9) Then
                             ' Overwrites the end with the current row's time. On every row but the
                             ' last, this is the same value just set above.
                             RCdisconnectEnde = Stoppuhr
@@ -1172,7 +1174,7 @@ Module Analyse
                         ' exceeds 2. A start of 10000 and a row at 12500 give 2.5, which writes
                         ' the warning and its release together.
                         If (Val(Zeitstempel) - magStart) / 1000 > 2 Then
-                            KomplettFlugBericht = KomplettFlugBericht & Stoppuhr & "  KOMPASS - Warnung : Magnetfeld Fehler für eine Dauer >2s oder magMod<" & Format(Val(var_MagnetfeldFehlerW1), "###0") & " oder magMod>" & Format(Val(var_MagnetfeldFehlerW2), "###0") & "  [ " & Format(((Val(Zeitstempel) - magStart) / 100000), "#0.0") & "s ]" & vbCrLf
+                            KomplettFlugBericht = KomplettFlugBericht & Stoppuhr & "  KOMPASS - Warnung : Magnetfeld Fehler für eine Dauer >2s oder magMod<" & Format(Val(var_MagnetfeldFehlerW1), "###0") & " oder magMod>" & Format(Val(var_MagnetfeldFehlerW2), "###0") & "  [ " & Format(((Val(Zeitstempel) - magStart) / 1000), "#0.0") & "s ]" & vbCrLf
                             KomplettFlugBericht = KomplettFlugBericht & Stoppuhr & "  KOMPASS - Warnung wurde aufgehoben " & vbCrLf
                             magcheck = False
                         End If

@@ -23,9 +23,33 @@ Public Class BerichtTests
                         Assert.Contains(Stick, Text)
                     Next
                     Dim Ende = Text.Substring(Text.IndexOf("RECORD-ENDE"))
-                    For Each Zeile In {"00:35   (mm:ss)", "akt. Longitude           :  8.503500", "maximale Entfernung zum HP   : 420m", "gesamte Flugstrecke          : 525m", "maximale erreichte Flughöhe  : 950m"}
+                    For Each Zeile In {"00:35   (mm:ss)", "akt. Longitude           :  8.503500", "maximale Entfernung zum HP   : 420m", "gesamte Flugstrecke          : 525m", "maximale erreichte Flughöhe  : 950m", "P-Mode (Positioning ) : 390m", "S-Mode (Sport)        : 0m"}
                         Assert.Contains(Zeile, Ende)
                     Next
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub WarnbloeckeUmfassenDieEpisodeBisZumFensterendeMitIhrenWerten()
+        Gui.Run(Sub()
+                    ' Satelliten und Akkutemperatur ab 00:15 bis zum Ende auffällig: je ein Block, der am letzten Datensatz des Fensters (00:26) schließt
+                    Gui.LadeLog(SchnellanalyseTests.Abwandlung("Auffaellig", 20, 40, "5.0", 5, 63))
+                    Forms.Haubtansicht.BerichtToolStripMenuItem.PerformClick()
+                    Dim Text = Bericht()
+                    Assert.Single(Regex.Matches(Text, "WENIG SATELLITEN"))
+                    Assert.Contains("WENIG SATELLITEN" & vbCrLf & Space(35) & "00:15 - ", Text)
+                    Assert.Contains("Akkutemperatur WARNUNG > Limit (15 )" & vbCrLf & Space(35) & "00:15 - 00:26", Text)
+                    Gui.LadeLog(SchnellanalyseTests.Abwandlung("Unterspannung", 20, 22, "9.50", 62))
+                    Forms.Haubtansicht.BerichtToolStripMenuItem.PerformClick()
+                    Text = Bericht()
+                    Assert.Contains("GESAMTSPANNUNG KRITISCH" & vbCrLf & Space(35) & "00:15 - 00:18", Text)
+                    Assert.Contains("akt. Akku-Spannung (V)      : " & Format(9.5, "00.00") & " V", Text)
+                    ' Zeitstempel in Millisekunden: Magnetfeldfehler ab 11000, die Warnung fällt nach mehr als 2 s (13100)
+                    Dim Pfad = SchnellanalyseTests.Abwandlung("Kompass", 10, 10, "1000", 23)
+                    File.WriteAllText(Pfad, String.Join(vbCrLf, File.ReadAllLines(Pfad).Select(Function(z) Regex.Replace(z, "^(\d+),([\d.]+)", Function(m) m.Groups(1).Value & "," & CInt(Val(m.Groups(2).Value) * 1000)))) & vbCrLf)
+                    Gui.LadeLog(Pfad)
+                    Forms.Haubtansicht.BerichtToolStripMenuItem.PerformClick()
+                    Assert.Contains("magMod>1700  [ " & Format(2.1, "#0.0") & "s ]", Bericht())
                 End Sub)
     End Sub
 
